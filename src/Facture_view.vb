@@ -161,7 +161,7 @@ Public Class Facture_view
                 document.Open()
 
                 ' Define the fonts
-                Dim font As New Font(CType(8, iTextSharp.text.Font.FontFamily))
+                Dim font As New Font(8)
 
 
                 'LOGO
