@@ -283,6 +283,7 @@ Public Class Options_app
 
                 ' Mettre à jour le PictureBox avec l'image redimensionnée
                 PictureBox_logo.Image = resizedImage
+                TextBox_logo.Text = savePath
 
                 MessageBox.Show("Le logo a été enregistré avec succès.")
             End If

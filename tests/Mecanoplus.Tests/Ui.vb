@@ -53,12 +53,14 @@ Public Module Ui
         If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
     End Sub
 
-    ''' <summary>A fresh start for a test: no open form, no message, the given role, and the listed tables emptied.</summary>
+    ''' <summary>A fresh start for a test: no open form, no message, the settings' defaults with the given role, and the listed tables emptied.</summary>
     Public Sub Reset(role As String, ParamArray tables() As String)
         Run(Sub()
                 For Each ouvert As Form In Windows.Forms.Application.OpenForms.Cast(Of Form)().ToArray()
                     ouvert.Dispose()
                 Next
+                Settings.Reset()
+                Settings.datasource = Donnees
                 Settings.role = role
                 Settings.Connected_user = "admin"
             End Sub)

@@ -1,0 +1,168 @@
+Public Class ReparationTests
+
+    ' A new repair opened from the main window's plate entry, on a catalogue with one model and one part.
+    Private Function NouvelleReparation() As Mecano_plus.reparation_new
+        Reset("Admin", "activites", "Pieces_activite", "modeles_vhl", "Pieces_list")
+        Sql("INSERT INTO modeles_vhl (Marque, Modele) VALUES ('Renault', 'Clio'), ('Renault', 'Megane'), ('Peugeot', '208')")
+        Sql("INSERT INTO Pieces_list (L1, L2, L3, L4, L5) VALUES ('Moteur', 'Filtration', 'Filtres', 'Filtre à huile', 'Bosch'), ('Moteur', 'Filtration', 'Filtres', 'Filtre à air', 'Mann')")
+        Dim principal As Mecano_plus.Defaut_form = Forms.Defaut_form
+        principal.Show()
+        principal.searchimmat_TBox_immat1.Text = "12345"
+        principal.searchimmat_ComboBox.Text = "A"
+        principal.searchimmat_TBox_immat2.Text = "6"
+        principal.Button_recherche_immat.PerformClick()
+        Return Forms.reparation_new
+    End Function
+
+    Private Sub AjouterPiece(r As Mecano_plus.reparation_new, l4 As String, quantite As String, prix As String)
+        r.ComboBox_piece_L3.SelectedItem = "Filtres"
+        r.ComboBox_piece_L4.SelectedItem = l4
+        r.ComboBox_piece_L5.SelectedIndex = 1
+        r.ComboBox_qte_piece.SelectedItem = quantite
+        r.TextBox_pu_piece.Text = prix
+        r.Button_valider_pieces.PerformClick()
+    End Sub
+
+    Private Sub RemplirEtAllerALaFacturation(r As Mecano_plus.reparation_new)
+        r.ComboBox_Marque_vhl.SelectedItem = "Renault"
+        r.ComboBox_modele_vhl.SelectedItem = "Clio"
+        r.TextBox_km.Text = "120000"
+        r.ComboBox_nature_travaux.SelectedItem = "Mécanique"
+        r.ComboBox_owner.SelectedItem = "Admin,Garage"
+        AllerAuxPieces(r)
+        AjouterPiece(r, "Filtre à huile", "3", "12,50")
+        AjouterPiece(r, "Filtre à air", "1", "20")
+        r.Button_suivant.PerformClick()
+        r.TextBox_prix_mo.Text = "100"
+        r.ComboBox_pay_method.SelectedItem = "Chèque"
+        r.TextBox_info_cheque.Text = "Chèque n° 42"
+        r.TextBox_avance.Text = "50"
+    End Sub
+
+    ' The arrows are the only way through the tabs; the parts tab is the fourth.
+    Private Sub AllerAuxPieces(r As Mecano_plus.reparation_new)
+        For i = 1 To 3
+            r.Button_suivant.PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Enregistrer_EcritLActiviteEtVideLImmatriculation()
+        Run(Sub()
+                Dim r = NouvelleReparation()
+                Assert.Equal("000001", r.TextBox_id.Text)
+                Assert.Equal({"", "Renault", "Peugeot"}, r.ComboBox_Marque_vhl.Items.Cast(Of String)())
+                RemplirEtAllerALaFacturation(r)
+                Assert.Equal({"Clio", "Megane"}, r.ComboBox_modele_vhl.Items.Cast(Of String)())
+                Assert.True(r.Button_valider.Visible)
+                Assert.True(r.DateTimePicker_date_cheque.Visible)
+                Assert.Equal("157,5", r.TextBox_total_ttc.Text)
+                Assert.Equal("126", r.TextBox_total_ht.Text)
+
+                r.Button_valider.PerformClick()
+
+                Assert.True(r.IsDisposed)
+                Assert.Equal("", Forms.Defaut_form.searchimmat_TBox_immat1.Text)
+                Assert.Equal("", Forms.Defaut_form.searchimmat_TBox_immat2.Text)
+            End Sub)
+        Assert.Equal("12345-A-6|Renault|Clio|120000|Mécanique|Admin,Garage|57,50|100|157,5|126|50|Chèque|Chèque n° 42|" & Date.Today.ToString("yyyy-MM-dd"),
+                     Sql("SELECT Immatriculation || '|' || [Marque véhicule] || '|' || [Modèle véhicule] || '|' || Km || '|' || [Nature des travaux] || '|' || [Personne en charge] || '|' || [Prix Pièces] || '|' || [Prix main d'oeuvre] || '|' || [Total TTC] || '|' || [Total  HT] || '|' || Avance || '|' || [Méthode de paiement] || '|' || [infos paiement] || '|' || date([Date d'entrée]) FROM activites WHERE ID = 1"))
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM Pieces_activite WHERE ID_facture = '000001'"))
+    End Sub
+
+    <Fact>
+    Public Sub PieceAjouteePuisSupprimee_SuitLeTotal()
+        Run(Sub()
+                Dim r = NouvelleReparation()
+                AllerAuxPieces(r)
+                AjouterPiece(r, "Filtre à huile", "3", "12,50")
+                Assert.Equal("Filtre à huile/Bosch", r.Label_piece_concatener.Text)
+                Assert.Equal("37,50", r.TextBox_total_pu.Text)
+                AjouterPiece(r, "Filtre à air", "2", "10")
+                Assert.Equal("57,50", r.Label_total_piece.Text)
+
+                Dim clic = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                clic.Invoke(r.DataGridView_list_pieces, {New DataGridViewCellEventArgs(2, 0)})
+
+                Assert.Equal("20", r.Label_total_piece.Text)
+                Assert.Equal("20", r.TextBox_prix_pieces.Text)
+            End Sub)
+        Assert.Equal("Filtre à air/Mann|2|10|20", Sql("SELECT pieces || '|' || qte_piece || '|' || Prix_unit || '|' || Prix_piece FROM Pieces_activite WHERE ID_facture = '000001'"))
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM Pieces_activite"))
+    End Sub
+
+    <Fact>
+    Public Sub ChampObligatoireVide_Refuse()
+        Run(Sub()
+                Dim r = NouvelleReparation()
+                r.ComboBox_Marque_vhl.SelectedItem = "Renault"
+                r.ComboBox_modele_vhl.SelectedItem = "Clio"
+                r.ComboBox_nature_travaux.SelectedItem = "Mécanique"
+                AllerAuxPieces(r)
+                r.Button_suivant.PerformClick()
+                r.Button_valider.PerformClick()
+                Assert.False(r.IsDisposed)
+            End Sub)
+        Assert.Equal({"Veuillez remplir tous les champs obligatoires. "}, Messages)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM activites"))
+    End Sub
+
+    <Fact>
+    Public Sub ChampsNumeriques_ChiffresEtUneVirgule()
+        Run(Sub()
+                Dim r = NouvelleReparation()
+                r.TextBox_avance.Text = ""
+                Taper(r.TextBox_avance, "12a,5,0")
+                Assert.Equal("12,50", r.TextBox_avance.Text)
+            End Sub)
+        Assert.Equal({Mecano_plus.ERROR_TEXTBOX_NUM}, Messages)
+    End Sub
+
+    <Fact>
+    Public Sub Facture_ReprendLesPiecesEtLesTotaux()
+        Run(Sub()
+                Dim r = NouvelleReparation()
+                RemplirEtAllerALaFacturation(r)
+                r.Button_pdf.PerformClick()
+
+                Dim f As Mecano_plus.Facture_view = Forms.Facture_view
+                Assert.Same(Forms.Defaut_form, f.MdiParent)
+                Assert.Equal("Facture N° 000001", f.Label_facture_titre.Text)
+                Assert.Equal(2, f.DataGridView_detail_facture.Rows.Count)
+                Assert.Equal("57,50", f.Label_factureview_pieces.Text)
+                Assert.Equal("157,5", f.Label_factureview_total_TTC.Text)
+                Assert.Equal("126", f.Label_factureview_totalHT.Text)
+                Assert.Equal("31,5", f.Label_factureview_total_TVA.Text)
+                Assert.Equal("107,5", f.Label_factureview_reste.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Facture_EcritLePdf()
+        Dim pdf As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
+        Dim logo As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
+        Using image As New Drawing.Bitmap(20, 20)
+            image.Save(logo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Run(Sub()
+                Dim r = NouvelleReparation()
+                Forms.Defaut_form.Button_options.PerformClick()
+                Dim options As Mecano_plus.Options_app = Forms.Options_app
+                options.Button_options_facturation.PerformClick()
+                Fichiers.Enqueue(logo)
+                options.Button_change_logo.PerformClick()
+                options.TextBox_company_name.Text = "Garage du Centre"
+                options.Button_options_valider.PerformClick()
+                Assert.True(IO.File.Exists(Settings.logo_facture))
+                RemplirEtAllerALaFacturation(r)
+                r.Button_pdf.PerformClick()
+                Fichiers.Enqueue(pdf)
+                Forms.Facture_view.Button_pdf.PerformClick()
+            End Sub)
+        Dim texte As String = Process.Start(New ProcessStartInfo("pdftotext", "-enc UTF-8 """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}).StandardOutput.ReadToEnd()
+        Assert.Contains("Garage du Centre", texte)
+        Assert.Contains("Facture N° :000001", texte)
+        Assert.Contains("Filtre à air/Mann", texte)
+        Assert.Contains("157,5 dh", texte)
+    End Sub
+End Class
