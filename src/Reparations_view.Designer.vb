@@ -31,10 +31,13 @@ Partial Class Reparations_view
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.DataGridView_reparation = New System.Windows.Forms.DataGridView()
         Me.StatusStrip1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel3.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        CType(Me.DataGridView_reparation, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'StatusStrip1
@@ -105,11 +108,24 @@ Partial Class Reparations_view
         '
         'Panel4
         '
+        Me.Panel4.Controls.Add(Me.DataGridView_reparation)
         Me.Panel4.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel4.Location = New System.Drawing.Point(0, 0)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(1091, 488)
         Me.Panel4.TabIndex = 0
+        '
+        'DataGridView_reparation
+        '
+        Me.DataGridView_reparation.AllowUserToAddRows = False
+        Me.DataGridView_reparation.AllowUserToDeleteRows = False
+        Me.DataGridView_reparation.BackgroundColor = System.Drawing.SystemColors.Window
+        Me.DataGridView_reparation.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridView_reparation.Location = New System.Drawing.Point(0, 0)
+        Me.DataGridView_reparation.Name = "DataGridView_reparation"
+        Me.DataGridView_reparation.ReadOnly = True
+        Me.DataGridView_reparation.Size = New System.Drawing.Size(1091, 488)
+        Me.DataGridView_reparation.TabIndex = 0
         '
         'Reparations_view
         '
@@ -128,6 +144,8 @@ Partial Class Reparations_view
         Me.Panel2.PerformLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel3.ResumeLayout(False)
+        Me.Panel4.ResumeLayout(False)
+        CType(Me.DataGridView_reparation, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -162,4 +180,5 @@ Partial Class Reparations_view
     Friend WithEvents Label_username As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridView_reparation As System.Windows.Forms.DataGridView
 End Class

@@ -1,0 +1,64 @@
+Public Class ReparationsListeTests
+
+    ' Four repairs: ten days ago, two months ago, on the morning of the day six months ago, and the evening before it.
+    Private ReadOnly sixMois As Date = Date.Today.AddMonths(-6)
+
+    Private Function ListeDesReparations() As Mecano_plus.Reparation_admin
+        Reset("Admin", "activites")
+        Dim dates = {Date.Today.AddDays(-10).AddHours(9), Date.Today.AddMonths(-2).AddHours(14), sixMois.AddHours(10.5), sixMois.AddMinutes(-1)}
+        Dim plaques = {"111-A-1", "222-B-6", "333-A-1", "444-D-6"}
+        For i = 0 To 3
+            Sql("INSERT INTO activites (ID, Immatriculation, [Date d'entrée]) VALUES (?, ?, ?)", i + 1, plaques(i), dates(i).ToString("yyyy-MM-dd HH:mm:ss"))
+        Next
+        Forms.Defaut_form.Show()
+        Forms.Defaut_form.Button_reparations.PerformClick()
+        Return Forms.Reparation_admin
+    End Function
+
+    Private Function Plaques(liste As Mecano_plus.Reparation_admin) As String()
+        Return liste.DataGridView_repar_admin.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Immatriculation").Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub FiltreDate_DepuisLaPeriodeParDefautPuisDepuisUnJour()
+        Run(Sub()
+                Dim liste = ListeDesReparations()
+                Assert.Equal({"111-A-1", "222-B-6"}, Plaques(liste))
+                Assert.Equal("2 enregistrement(s) trouvée(s)", Forms.Defaut_form.Defaut_counter.Text)
+
+                liste.filtre_date.Value = sixMois
+                Assert.Equal({"111-A-1", "222-B-6", "333-A-1"}, Plaques(liste))
+
+                liste.Button_refresh_date.PerformClick()
+                Assert.Empty(Plaques(liste))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FiltreImmatriculation_RestreintPuisRafraichit()
+        Run(Sub()
+                Dim liste = ListeDesReparations()
+                liste.filtre_immat.Text = "-a-"
+                Assert.Equal({"111-A-1", "333-A-1"}, Plaques(liste))
+                Assert.Equal("2 enregistrement(s) trouvée(s)", Forms.Defaut_form.Defaut_counter.Text)
+
+                liste.Button_refresh_immat.PerformClick()
+                Assert.Equal(4, Plaques(liste).Length)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClic_AfficheLaReparation()
+        Run(Sub()
+                Dim liste = ListeDesReparations()
+                Dim clic = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                clic.Invoke(liste.DataGridView_repar_admin, {New DataGridViewCellEventArgs(1, 1)})
+
+                Dim vue As Mecano_plus.Reparations_view = Forms.Reparations_view
+                Assert.Same(Forms.Defaut_form, vue.MdiParent)
+                Assert.Equal(1, vue.DataGridView_reparation.Rows.Count)
+                Assert.Equal("222-B-6", vue.DataGridView_reparation.Rows(0).Cells("Immatriculation").Value)
+            End Sub)
+        Assert.Empty(Messages)
+    End Sub
+End Class
