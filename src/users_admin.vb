@@ -59,11 +59,11 @@ Public Class users_admin
     Sub nomprenomconcatener()
         TextBox_nom_prenom.Text = TextBox_Nom.Text + "," + TextBox_Prénom.Text
     End Sub
-    Private Sub TextBox_Prénom_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox_Prénom_TextChanged(sender As Object, e As EventArgs) Handles TextBox_Prénom.TextChanged
         nomprenomconcatener()
     End Sub
 
-    Private Sub CheckBox_mdp_visible_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox_mdp_visible_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_mdp_visible.CheckedChanged
         If CheckBox_mdp_visible.Checked Then
             TextBox_mdp.PasswordChar = ChrW(0)
         Else
@@ -120,7 +120,7 @@ Public Class users_admin
         Me.Close()
     End Sub
 
-    Private Sub TextBox_Nom_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox_Nom_TextChanged(sender As Object, e As EventArgs) Handles TextBox_Nom.TextChanged
         nomprenomconcatener()
     End Sub
 End Class
