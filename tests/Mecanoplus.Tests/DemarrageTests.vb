@@ -3,11 +3,16 @@ Public Class DemarrageTests
     <Fact>
     Public Sub PremierDemarrage_AssistantPuisConnexion()
         Reset("")
+        Dim autre As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".accdb")
+        IO.File.Copy(Donnees, autre)
         Run(Sub()
                 Settings.Activation = ""
                 Forms.Login_form.Show()
                 Dim assistant As Mecano_plus.Welcome = Forms.Welcome
                 Assert.True(assistant.Visible)
+                Fichiers.Enqueue(autre)
+                assistant.Button_changesourcedonnees.PerformClick()
+                Assert.Equal(autre, Settings.datasource)
 
                 assistant.Button_welcome_validate.PerformClick()
 

@@ -1,7 +1,5 @@
 Public Class ModelesTests
 
-    Private ReadOnly doubleClic As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-
     Private Function ListeDesModeles(role As String) As Mecano_plus.Modeles_vehicules
         Reset(role, "modeles_vhl")
         Sql("INSERT INTO modeles_vhl (Marque, Modele, [Année de production], [Fin de production]) VALUES ('Renault', 'Clio', '1990', '2019'), ('Peugeot', '208', '2012', ''), ('Renault', 'Megane', '1995', '')")
@@ -15,7 +13,7 @@ Public Class ModelesTests
     End Function
 
     Private Sub DoubleCliquer(liste As Mecano_plus.Modeles_vehicules, ligne As Integer)
-        doubleClic.Invoke(liste.DataGridView_modeles_vhl, {New DataGridViewCellMouseEventArgs(1, ligne, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+        Declencher(liste.DataGridView_modeles_vhl, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(1, ligne, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
     End Sub
 
     <Fact>

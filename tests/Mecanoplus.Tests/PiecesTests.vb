@@ -1,7 +1,5 @@
 Public Class PiecesTests
 
-    Private ReadOnly doubleClic As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-
     Private Function Catalogue() As Mecano_plus.Pieces_gestion
         Reset("Admin", "Pieces_list")
         Sql("INSERT INTO Pieces_list (L1, L2, L3, L4, L5) VALUES ('Moteur', 'Filtration', 'Filtres', 'Filtre à huile', 'Bosch'), ('Moteur', 'Filtration', 'Filtres', 'Filtre à air', 'Mann'), ('Châssis', 'Freinage', 'Freins', 'Plaquettes', 'Brembo')")
@@ -74,14 +72,14 @@ Public Class PiecesTests
     Public Sub ModifierPuisSupprimer_ApresConfirmation()
         Run(Sub()
                 Dim c = Catalogue()
-                doubleClic.Invoke(c.DataGridView_pieces, {New DataGridViewCellEventArgs(1, 0)})
+                Declencher(c.DataGridView_pieces, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
                 Dim fiche As Mecano_plus.piece_modification = Forms.piece_modification
                 Assert.Equal("Filtre à huile", fiche.TextBox_L4.Text)
                 fiche.TextBox_L5.Text = "Purflux"
                 fiche.Button_modifier.PerformClick()
                 Assert.True(fiche.IsDisposed)
 
-                doubleClic.Invoke(c.DataGridView_pieces, {New DataGridViewCellEventArgs(1, 1)})
+                Declencher(c.DataGridView_pieces, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 1))
                 Forms.piece_modification.Button_supprimer.PerformClick()
                 Assert.Equal({"Filtre à huile", "Plaquettes"}, L4Affiches(c))
             End Sub)

@@ -81,8 +81,7 @@ Public Class ReparationTests
                 AjouterPiece(r, "Filtre à air", "2", "10")
                 Assert.Equal("57,50", r.Label_total_piece.Text)
 
-                Dim clic = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                clic.Invoke(r.DataGridView_list_pieces, {New DataGridViewCellEventArgs(2, 0)})
+                Declencher(r.DataGridView_list_pieces, "OnCellDoubleClick", New DataGridViewCellEventArgs(2, 0))
 
                 Assert.Equal("20", r.Label_total_piece.Text)
                 Assert.Equal("20", r.TextBox_prix_pieces.Text)

@@ -51,8 +51,7 @@ Public Class ReparationsListeTests
     Public Sub DoubleClic_AfficheLaReparation()
         Run(Sub()
                 Dim liste = ListeDesReparations()
-                Dim clic = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                clic.Invoke(liste.DataGridView_repar_admin, {New DataGridViewCellEventArgs(1, 1)})
+                Declencher(liste.DataGridView_repar_admin, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 1))
 
                 Dim vue As Mecano_plus.Reparations_view = Forms.Reparations_view
                 Assert.Same(Forms.Defaut_form, vue.MdiParent)

@@ -89,9 +89,14 @@ Public Module Ui
     Public Sub Taper(boite As TextBox, texte As String)
         For Each c As Char In texte
             Dim touche As New KeyPressEventArgs(c)
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(boite, {touche})
+            Declencher(boite, "OnKeyPress", touche)
             If Not touche.Handled Then boite.AppendText(c)
         Next
+    End Sub
+
+    ''' <summary>Raises one of the control's events (OnLeave, OnCellDoubleClick ...) as the user's action does.</summary>
+    Public Sub Declencher(controle As Control, methode As String, args As EventArgs)
+        controle.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(controle, {args})
     End Sub
 
     Private Sub Repondre(sender As Object, e As EventArgs)
