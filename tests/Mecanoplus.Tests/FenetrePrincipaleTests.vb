@@ -1,14 +1,20 @@
 Public Class FenetrePrincipaleTests
 
+    ' The login window, with the account typed in and Connexion clicked.
+    Friend Shared Function Connecter(login As String, mdp As String) As Mecano_plus.Login_form
+        Dim connexion As Mecano_plus.Login_form = Forms.Login_form
+        connexion.Show()
+        connexion.Login_TBox_id.Text = login
+        connexion.Login_TBox_mdp.Text = mdp
+        connexion.Login_button_validate.PerformClick()
+        Return connexion
+    End Function
+
     <Fact>
     Public Sub Connexion_OuvreLaFenetrePrincipale()
         Reset("")
         Run(Sub()
-                Dim connexion As Mecano_plus.Login_form = Forms.Login_form
-                connexion.Show()
-                connexion.Login_TBox_id.Text = "admin"
-                connexion.Login_TBox_mdp.Text = "admin"
-                connexion.Login_button_validate.PerformClick()
+                Dim connexion = Connecter("admin", "admin")
 
                 Assert.True(connexion.IsDisposed)
                 Assert.True(Forms.Defaut_form.Visible)
@@ -22,11 +28,7 @@ Public Class FenetrePrincipaleTests
     Public Sub MotDePasseFaux_RefuseEtEfface()
         Reset("")
         Run(Sub()
-                Dim connexion As Mecano_plus.Login_form = Forms.Login_form
-                connexion.Show()
-                connexion.Login_TBox_id.Text = "admin"
-                connexion.Login_TBox_mdp.Text = "faux"
-                connexion.Login_button_validate.PerformClick()
+                Dim connexion = Connecter("admin", "faux")
 
                 Assert.False(connexion.IsDisposed)
                 Assert.Equal("", connexion.Login_TBox_id.Text)
@@ -43,12 +45,7 @@ Public Class FenetrePrincipaleTests
                 Dim lien = Mecano_plus.connexionstring.con
                 Mecano_plus.connexionstring.con = Activator.CreateInstance(lien.GetType(), "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & absent)
                 Try
-                    Dim connexion As Mecano_plus.Login_form = Forms.Login_form
-                    connexion.Show()
-                    connexion.Login_TBox_id.Text = "admin"
-                    connexion.Login_TBox_mdp.Text = "admin"
-                    connexion.Login_button_validate.PerformClick()
-                    Assert.False(connexion.IsDisposed)
+                    Assert.False(Connecter("admin", "admin").IsDisposed)
                 Finally
                     Mecano_plus.connexionstring.con = lien
                 End Try

@@ -64,6 +64,11 @@ Public Class ReparationTests
                 Assert.True(r.IsDisposed)
                 Assert.Equal("", Forms.Defaut_form.searchimmat_TBox_immat1.Text)
                 Assert.Equal("", Forms.Defaut_form.searchimmat_TBox_immat2.Text)
+
+                Forms.Defaut_form.searchimmat_TBox_immat1.Text = "777"
+                Forms.Defaut_form.searchimmat_TBox_immat2.Text = "1"
+                Forms.Defaut_form.Button_recherche_immat.PerformClick()
+                Assert.Equal("2", Forms.reparation_new.TextBox_id_facture.Text)
             End Sub)
         Assert.Equal("12345-A-6|Renault|Clio|120000|Mécanique|Admin,Garage|57,50|100|157,5|126|50|Chèque|Chèque n° 42|" & Date.Today.ToString("yyyy-MM-dd"),
                      Sql("SELECT Immatriculation || '|' || [Marque véhicule] || '|' || [Modèle véhicule] || '|' || Km || '|' || [Nature des travaux] || '|' || [Personne en charge] || '|' || [Prix Pièces] || '|' || [Prix main d'oeuvre] || '|' || [Total TTC] || '|' || [Total  HT] || '|' || Avance || '|' || [Méthode de paiement] || '|' || [infos paiement] || '|' || date([Date d'entrée]) FROM activites WHERE ID = 1"))

@@ -24,12 +24,7 @@ Public Class UtilisateursTests
                 ecran.Button_valider.PerformClick()
                 Assert.True(ecran.IsDisposed)
 
-                Dim connexion As Mecano_plus.Login_form = Forms.Login_form
-                connexion.Show()
-                connexion.Login_TBox_id.Text = "paul"
-                connexion.Login_TBox_mdp.Text = "nouveau"
-                connexion.Login_button_validate.PerformClick()
-                Assert.True(connexion.IsDisposed)
+                Assert.True(FenetrePrincipaleTests.Connecter("paul", "nouveau").IsDisposed)
             End Sub)
         Assert.Equal({"L'enregistrement a été mis à jour avec succès!"}, Messages)
         Assert.Equal("Durand|Paul|Durand,Paul|nouveau|Admin", Sql("SELECT Nom || '|' || [Prénom] || '|' || nom_prenom || '|' || mdp || '|' || role FROM users WHERE id = 2"))
