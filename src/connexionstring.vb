@@ -19,7 +19,7 @@ Module connexionstring
     End Function
     Public Function firstrun()
         Try
-            If My.Settings.Activation = Nothing OrElse My.Settings.Activation = "Oui" Then
+            If My.Settings.Activation = Nothing OrElse My.Settings.Activation <> "Oui" Then
                 Return True
             End If
         Catch ex As Exception

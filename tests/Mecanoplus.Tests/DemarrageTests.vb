@@ -21,4 +21,15 @@ Public Class DemarrageTests
                 Assert.True(Forms.Login_form.Visible)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DemarrageSuivant_ConnexionSansAssistant()
+        Reset("")
+        Run(Sub()
+                Settings.Activation = "Oui"
+                Forms.Login_form.Show()
+                Assert.True(Forms.Login_form.Visible)
+                Assert.DoesNotContain(Windows.Forms.Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is Mecano_plus.Welcome)
+            End Sub)
+    End Sub
 End Class
