@@ -41,7 +41,7 @@ Namespace Global.System.Data.OleDb
             If String.IsNullOrEmpty(source) OrElse Not IO.File.Exists(source) Then
                 Throw New IO.FileNotFoundException("Fichier '" & source & "' introuvable.", source)
             End If
-            lien = New SqliteConnection("Data Source=" & source & ";FailIfMissing=True")
+            lien = New SqliteConnection("Data Source=" & source)
             lien.Open()
         End Sub
 
