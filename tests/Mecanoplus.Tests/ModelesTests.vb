@@ -9,7 +9,7 @@ Public Class ModelesTests
     End Function
 
     Private Function Modeles(liste As Mecano_plus.Modeles_vehicules) As String()
-        Return liste.DataGridView_modeles_vhl.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Marque").Value) & " " & CStr(r.Cells("Modele").Value)).ToArray()
+        Return Lignes(liste.DataGridView_modeles_vhl, "Marque", "Modele")
     End Function
 
     Private Sub DoubleCliquer(liste As Mecano_plus.Modeles_vehicules, ligne As Integer)

@@ -9,7 +9,7 @@ Public Class PiecesTests
     End Function
 
     Private Function L4Affiches(c As Mecano_plus.Pieces_gestion) As String()
-        Return c.DataGridView_pieces.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("L4").Value)).ToArray()
+        Return Lignes(c.DataGridView_pieces, "L4")
     End Function
 
     <Fact>

@@ -16,7 +16,7 @@ Public Class ReparationsListeTests
     End Function
 
     Private Function Plaques(liste As Mecano_plus.Reparation_admin) As String()
-        Return liste.DataGridView_repar_admin.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Immatriculation").Value)).ToArray()
+        Return Lignes(liste.DataGridView_repar_admin, "Immatriculation")
     End Function
 
     <Fact>

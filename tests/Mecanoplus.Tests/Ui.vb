@@ -94,6 +94,11 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>The rows that the grid shows (its blank new row aside), each as the named cells joined by a space.</summary>
+    Public Function Lignes(grille As DataGridView, ParamArray colonnes() As String) As String()
+        Return grille.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join(" ", colonnes.Select(Function(c) CStr(r.Cells(c).Value)))).ToArray()
+    End Function
+
     ''' <summary>Raises one of the control's events (OnLeave, OnCellDoubleClick ...) as the user's action does.</summary>
     Public Sub Declencher(controle As Control, methode As String, args As EventArgs)
         controle.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(controle, {args})
