@@ -83,6 +83,7 @@ Public Class OptionsTests
                                      For i = 1 To requetes
                                          Dim requete = ecoute.GetContext()
                                          Dim octets = Text.Encoding.UTF8.GetBytes(contenu)
+                                         requete.Response.KeepAlive = False
                                          requete.Response.OutputStream.Write(octets, 0, octets.Length)
                                          requete.Response.Close()
                                      Next
