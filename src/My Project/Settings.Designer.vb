@@ -12,6 +12,15 @@ Namespace My
             End Get
         End Property
 
+        ' Mono writes every setting that this run did not assign as an empty value, so each one
+        ' gets its own value first and is written as it is.
+        Public Overrides Sub Save()
+            For Each reglage As Global.System.Configuration.SettingsProperty In Me.Properties
+                Me(reglage.Name) = Me(reglage.Name)
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("")> _
         Public Property Activation() As String

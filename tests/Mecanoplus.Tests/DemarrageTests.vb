@@ -32,4 +32,29 @@ Public Class DemarrageTests
                 Assert.DoesNotContain(Windows.Forms.Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is Mecano_plus.Welcome)
             End Sub)
     End Sub
+
+    ' A first start with no settings file: the data file is chosen in the wizard, which saves;
+    ' at the next start the login saves again, and the start after it finds every setting.
+    <Fact>
+    Public Sub DemarrageSuivant_ReglagesGardesApresLaConnexion()
+        Reset("")
+        Run(Sub()
+                For Each fichier In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories).Where(Function(f) f.Contains("Mecanoplus.Tests"))
+                    IO.File.Delete(fichier)
+                Next
+                Settings.Reload()
+                Settings.datasource = Donnees
+                Settings.tva = 0.1
+                Settings.Save()
+                Settings.Reload()
+                FenetrePrincipaleTests.Connecter("admin", "admin")
+                Settings.Reload()
+                Assert.Equal(Donnees, Settings.datasource)
+                Assert.Equal(Drawing.Color.SteelBlue, Settings.theme_color)
+                Assert.Equal(0.1, Settings.tva)
+                Forms.Defaut_form.Dispose()
+                Assert.True(FenetrePrincipaleTests.Connecter("admin", "admin").IsDisposed)
+            End Sub)
+        Assert.Empty(Messages)
+    End Sub
 End Class
