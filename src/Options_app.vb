@@ -247,6 +247,7 @@ Public Class Options_app
 
     Private Sub ComboBox_firstrun_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_activation_statut.SelectedIndexChanged
         If ComboBox_activation_statut.SelectedItem = "Oui" Then
+            My.Settings.Activation = "Oui"
             My.Settings.firstrun_date = Today.ToShortDateString.ToString()
             My.Settings.Save()
             Label_activation_statut.Text = My.Settings.Activation.ToString()

@@ -43,6 +43,19 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub Activation_NonPuisOui_GardeeAuDemarrageSuivant()
+        Run(Sub()
+                Dim o = Options("Admin")
+                o.ComboBox_activation_statut.SelectedItem = "Non"
+                Assert.Equal("", Settings.Activation)
+                o.ComboBox_activation_statut.SelectedItem = "Oui"
+                Assert.Equal("Oui", o.Label_activation_statut.Text)
+                Settings.Reload()
+                Assert.Equal("Oui", Settings.Activation)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CouleurDuTheme_RepeintLaFenetrePrincipale()
         Run(Sub()
                 Dim o = Options("Admin")
