@@ -96,9 +96,8 @@ Public Class Pieces_gestion
 
         'Filtre du datagrid et mise à jour de Me.DataGridView_pieces.DataSource avec le filtre
         If Not String.IsNullOrEmpty(selected_filtre2) Then
-            ' Setting RowFilter replaces the L3 filter set earlier, so the view then matches on L4
-            ' alone, not on both values.
-            CType(Me.DataGridView_pieces.DataSource, DataTable).DefaultView.RowFilter = String.Format("L4 = '{0}'", selected_filtre2.Replace("'", "''"))
+            ' The L3 value chosen first stays in the filter, so the view matches on both values.
+            CType(Me.DataGridView_pieces.DataSource, DataTable).DefaultView.RowFilter = String.Format("L3 = '{0}' AND L4 = '{1}'", Me.ComboBox_filtre1.Text.Replace("'", "''"), selected_filtre2.Replace("'", "''"))
         End If
 
     End Sub

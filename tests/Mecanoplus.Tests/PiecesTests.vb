@@ -55,15 +55,17 @@ Public Class PiecesTests
     Public Sub Filtres_L3PuisL4()
         Run(Sub()
                 Dim c = Catalogue()
+                Sql("INSERT INTO Pieces_list (L1, L2, L3, L4, L5) VALUES ('Châssis', 'Freinage', 'Freins', 'Filtre à air', 'Valeo')")
+                c.Button_refresh.PerformClick()
                 Assert.Equal({"Filtres", "Freins"}, c.ComboBox_filtre1.Items.Cast(Of String)())
                 c.ComboBox_filtre1.SelectedItem = "Filtres"
                 Assert.Equal({"Filtre à huile", "Filtre à air"}, L4Affiches(c))
                 Assert.Equal({"Filtre à huile", "Filtre à air"}, c.ComboBox_filtre2.Items.Cast(Of String)())
                 c.ComboBox_filtre2.SelectedItem = "Filtre à air"
-                Assert.Equal({"Filtre à air"}, L4Affiches(c))
+                Assert.Equal({"Filtre à air Mann"}, Lignes(c.DataGridView_pieces, "L4", "L5"))
 
                 c.Button_refresh.PerformClick()
-                Assert.Equal(3, L4Affiches(c).Length)
+                Assert.Equal(4, L4Affiches(c).Length)
                 Assert.Equal(2, c.ComboBox_filtre1.Items.Count)
             End Sub)
     End Sub
