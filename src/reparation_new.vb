@@ -323,9 +323,8 @@ Public Class reparation_new
         Else
             TextBox_total_ht.Text = "0"
         End If
-        ' prixttc runs last and, whenever both totals parse, replaces TextBox_total_ht with
-        ' TextBox_total_ttc times 0.8. A sum of 100 therefore always ends up showing 80 as HT,
-        ' whatever My.Settings.tva holds.
+        ' prixttc runs last and, whenever both totals parse, sets TextBox_total_ht again from
+        ' TextBox_total_ttc and My.Settings.tva.
         prixttc()
     End Sub
 
@@ -355,16 +354,14 @@ Public Class reparation_new
     End Sub
 
 
-    'PRIX TTC= Prix HT + 20 %
+    'PRIX HT= Prix TTC moins la TVA (taux des options, 20 % par défaut)
     Private Sub prixttc()
         Dim d As Double
         Dim a As Double
 
         If (Double.TryParse(TextBox_total_ttc.Text, d) AndAlso Double.TryParse(TextBox_total_ht.Text, a)) Then
 
-            ' The string "0,8" is converted to Double with the current culture, so it reads as 0.8
-            ' only where the comma is the decimal separator.
-            Dim s As Double = d * "0,8"
+            Dim s As Double = d - d * My.Settings.tva
 
             TextBox_total_ht.Text = s.ToString
         End If

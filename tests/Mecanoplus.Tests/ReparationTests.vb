@@ -123,10 +123,13 @@ Public Class ReparationTests
     End Sub
 
     <Fact>
-    Public Sub Facture_ReprendLesPiecesEtLesTotaux()
+    Public Sub Facture_ReprendLesPiecesEtLesTotauxAuTauxDeTva()
         Run(Sub()
                 Dim r = NouvelleReparation()
+                Settings.tva = 0.1
                 RemplirEtAllerALaFacturation(r)
+                Assert.Equal("141,75", r.TextBox_total_ht.Text)
+                Assert.Equal("96,75", r.TextBox_reste.Text)
                 r.Button_pdf.PerformClick()
 
                 Dim f As Mecano_plus.Facture_view = Forms.Facture_view
@@ -135,8 +138,8 @@ Public Class ReparationTests
                 Assert.Equal(2, f.DataGridView_detail_facture.Rows.Count)
                 Assert.Equal("57,50", f.Label_factureview_pieces.Text)
                 Assert.Equal("157,5", f.Label_factureview_total_TTC.Text)
-                Assert.Equal("126", f.Label_factureview_totalHT.Text)
-                Assert.Equal("31,5", f.Label_factureview_total_TVA.Text)
+                Assert.Equal("141,75", f.Label_factureview_totalHT.Text)
+                Assert.Equal("15,75", f.Label_factureview_total_TVA.Text)
                 Assert.Equal("107,5", f.Label_factureview_reste.Text)
             End Sub)
     End Sub
