@@ -21,7 +21,7 @@ Public Class Reparation_admin
             ' .Date drops the time so records entered on the chosen day itself still match.
             command.Parameters.Add("?", OleDbType.Date).Value = filtre_date.Value.Date
             da.SelectCommand = command
-            dt.Clear()
+            dt = New DataTable()
             da.Fill(dt)
             ' Clearing DataSource first forces the grid to rebind even when the same dt is
             ' assigned again.
@@ -100,6 +100,8 @@ Public Class Reparation_admin
                 Dim index As Integer = Convert.ToInt32(DataGridView_repar_admin.Rows(e.RowIndex).Cells("ID").Value)
                 My.Settings.id_recherche = index
 
+                ' An open details window is closed first, so a fresh one loads this repair.
+                Reparations_view.Close()
                 Reparations_view.MdiParent = Defaut_form
                 Reparations_view.Show()
                 Defaut_form.Defaut_counter.Text = " Sélection de enregistrement avec l'ID " & index

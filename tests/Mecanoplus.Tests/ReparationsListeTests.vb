@@ -10,7 +10,7 @@ Public Class ReparationsListeTests
         For i = 0 To 3
             Sql("INSERT INTO activites (ID, Immatriculation, [Date d'entrée]) VALUES (?, ?, ?)", i + 1, plaques(i), dates(i).ToString("yyyy-MM-dd HH:mm:ss"))
         Next
-        Forms.Defaut_form.Show()
+        FenetrePrincipaleTests.Connecter("admin", "admin")
         Forms.Defaut_form.Button_reparations.PerformClick()
         Return Forms.Reparation_admin
     End Function
@@ -23,6 +23,9 @@ Public Class ReparationsListeTests
     Public Sub FiltreDate_DepuisLaPeriodeParDefautPuisDepuisUnJour()
         Run(Sub()
                 Dim liste = ListeDesReparations()
+                Dim colonnes = liste.DataGridView_repar_admin.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Name).ToArray()
+                Assert.Equal({"ID", "Immatriculation"}, colonnes.Take(2))
+                Assert.Equal(27, colonnes.Length)
                 Assert.Equal({"111-A-1", "222-B-6"}, Plaques(liste))
                 Assert.Equal("2 enregistrement(s) trouvée(s)", Forms.Defaut_form.Defaut_counter.Text)
 
@@ -48,7 +51,7 @@ Public Class ReparationsListeTests
     End Sub
 
     <Fact>
-    Public Sub DoubleClic_AfficheLaReparation()
+    Public Sub DoubleClic_AfficheLaReparationPuisUneAutre()
         Run(Sub()
                 Dim liste = ListeDesReparations()
                 Declencher(liste.DataGridView_repar_admin, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 1))
@@ -57,6 +60,11 @@ Public Class ReparationsListeTests
                 Assert.Same(Forms.Defaut_form, vue.MdiParent)
                 Assert.Equal(1, vue.DataGridView_reparation.Rows.Count)
                 Assert.Equal("222-B-6", vue.DataGridView_reparation.Rows(0).Cells("Immatriculation").Value)
+
+                Declencher(liste.DataGridView_repar_admin, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+                vue = Forms.Reparations_view
+                Assert.Same(vue, Forms.Defaut_form.ActiveMdiChild)
+                Assert.Equal("111-A-1", vue.DataGridView_reparation.Rows(0).Cells("Immatriculation").Value)
             End Sub)
         Assert.Empty(Messages)
     End Sub
