@@ -165,7 +165,8 @@ Public Class Facture_view
 
 
                 'LOGO
-                Dim logo As Image = Image.GetInstance(My.Settings.logo_facture)
+                ' Given as a full path: iTextSharp turns a relative file name into a UNC address under Linux.
+                Dim logo As Image = Image.GetInstance(Path.GetFullPath(My.Settings.logo_facture))
                 ' Both sides are forced to 40, so a logo that is not square is stretched.
                 logo.ScaleAbsolute(40, 40) ' Set logo size
                 logo.Border = Rectangle.LEFT_BORDER Or Rectangle.RIGHT_BORDER Or Rectangle.TOP_BORDER Or Rectangle.BOTTOM_BORDER

@@ -428,7 +428,9 @@ Public Class reparation_new
 
     Private Sub Button_pdf_Click(sender As Object, e As EventArgs) Handles Button_pdf.Click
 
-        ' The invoice form is shown as an MDI child of Defaut_form.
+        ' The invoice form is shown as an MDI child of Defaut_form. An open one is closed first,
+        ' so a fresh one loads the current repair.
+        Facture_view.Close()
         Facture_view.MdiParent = Defaut_form
         Facture_view.Show()
 

@@ -77,7 +77,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("logo.png")> _
         Public Property logo_facture() As String
             Get
                 Return CType(Me("logo_facture"), String)

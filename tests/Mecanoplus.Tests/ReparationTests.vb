@@ -141,18 +141,44 @@ Public Class ReparationTests
                 Assert.Equal("141,75", f.Label_factureview_totalHT.Text)
                 Assert.Equal("15,75", f.Label_factureview_total_TVA.Text)
                 Assert.Equal("107,5", f.Label_factureview_reste.Text)
+
+                ' The invoice window stays open while repair 1 is saved and repair 2 is made.
+                r.Button_valider.PerformClick()
+                Forms.Defaut_form.searchimmat_TBox_immat1.Text = "777"
+                Forms.Defaut_form.searchimmat_TBox_immat2.Text = "1"
+                Forms.Defaut_form.Button_recherche_immat.PerformClick()
+                Dim r2 As Mecano_plus.reparation_new = Forms.reparation_new
+                AllerAuxPieces(r2)
+                AjouterPiece(r2, "Filtre à air", "2", "20")
+                r2.Button_suivant.PerformClick()
+                r2.Button_pdf.PerformClick()
+                Assert.True(f.IsDisposed)
+                Assert.Equal("Facture N° 2", Forms.Facture_view.Label_facture_titre.Text)
+                Assert.Equal({"Filtre à air/Mann 40"}, Lignes(Forms.Facture_view.DataGridView_detail_facture, "pieces", "Prix_piece"))
             End Sub)
     End Sub
 
+    Private Function TexteDuPdf(pdf As String) As String
+        Return Process.Start(New ProcessStartInfo("pdftotext", "-enc UTF-8 """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}).StandardOutput.ReadToEnd()
+    End Function
+
+    ' The first PDF with the settings' defaults (the logo shipped beside the program), the second
+    ' after a logo and the company name are chosen in Options.
     <Fact>
-    Public Sub Facture_EcritLePdf()
+    Public Sub Facture_EcritLePdfAvecLeLogoParDefautPuisLeLogoChoisi()
         Dim pdf As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
+        Dim pdf2 As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
         Dim logo As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
         Using image As New Drawing.Bitmap(20, 20)
             image.Save(logo, Drawing.Imaging.ImageFormat.Png)
         End Using
         Run(Sub()
                 Dim r = NouvelleReparation()
+                RemplirEtAllerALaFacturation(r)
+                r.Button_pdf.PerformClick()
+                Fichiers.Enqueue(pdf)
+                Forms.Facture_view.Button_pdf.PerformClick()
+
                 Forms.Defaut_form.Button_options.PerformClick()
                 Dim options As Mecano_plus.Options_app = Forms.Options_app
                 options.Button_options_facturation.PerformClick()
@@ -161,15 +187,14 @@ Public Class ReparationTests
                 options.TextBox_company_name.Text = "Garage du Centre"
                 options.Button_options_valider.PerformClick()
                 Assert.True(IO.File.Exists(Settings.logo_facture))
-                RemplirEtAllerALaFacturation(r)
                 r.Button_pdf.PerformClick()
-                Fichiers.Enqueue(pdf)
+                Fichiers.Enqueue(pdf2)
                 Forms.Facture_view.Button_pdf.PerformClick()
             End Sub)
-        Dim texte As String = Process.Start(New ProcessStartInfo("pdftotext", "-enc UTF-8 """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}).StandardOutput.ReadToEnd()
-        Assert.Contains("Garage du Centre", texte)
+        Dim texte As String = TexteDuPdf(pdf)
         Assert.Contains("Facture N° :000001", texte)
         Assert.Contains("Filtre à air/Mann", texte)
         Assert.Contains("157,5 dh", texte)
+        Assert.Contains("Garage du Centre", TexteDuPdf(pdf2))
     End Sub
 End Class

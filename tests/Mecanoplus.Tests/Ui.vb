@@ -112,7 +112,8 @@ Public Module Ui
                 ouvert.DialogResult = Reponse
             ElseIf GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic).IsInstanceOfType(ouvert) Then
                 Dim boite As Object = type.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(ouvert)
-                If TypeOf boite Is FileDialog AndAlso Fichiers.Count > 0 Then
+                If TypeOf boite Is FileDialog AndAlso ApercusEnCours(boite) Then
+                ElseIf TypeOf boite Is FileDialog AndAlso Fichiers.Count > 0 Then
                     CType(Champ(GetType(FileDialog), boite, "fileNameComboBox"), ComboBox).Text = Fichiers.Dequeue()
                     GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(boite, {Nothing, EventArgs.Empty})
                 ElseIf TypeOf boite Is ColorDialog Then
@@ -124,6 +125,24 @@ Public Module Ui
             End If
         Next
     End Sub
+
+    ' Mono draws the thumbnails of a file dialog's images on a thread that holds a lock while it
+    ' waits for this thread, and closing the dialog takes that lock: both would wait for ever. So the
+    ' thumbnails are stopped first, and the dialog is answered at a later tick, once the lock is free.
+    Private Function ApercusEnCours(boite As FileDialog) As Boolean
+        Dim vue As Object = Champ(GetType(FileDialog), boite, "mwfFileView")
+        Dim apercus As Object = Champ(vue.GetType(), vue, "thumbCreator")
+        If apercus Is Nothing Then Return False
+        Dim arret As FieldInfo = apercus.GetType().GetField("stopped", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If Not CBool(arret.GetValue(apercus)) Then
+            arret.SetValue(apercus, True)
+            Return True
+        End If
+        Dim verrou As Object = Champ(apercus.GetType(), apercus, "lockobject")
+        If Not Monitor.TryEnter(verrou) Then Return True
+        Monitor.Exit(verrou)
+        Return False
+    End Function
 
     Private Function Champ(type As Type, objet As Object, nom As String) As Object
         Return type.GetField(nom, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(objet)
