@@ -40,6 +40,8 @@ Public Class Reparation_admin
             Defaut_form.Defaut_counter.Text = i.ToString() + " enregistrement(s) trouvée(s)"
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -73,6 +75,8 @@ Public Class Reparation_admin
             Defaut_form.Defaut_counter.Text = i.ToString() + " enregistrement(s) trouvée(s)"
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -138,6 +142,8 @@ Public Class Reparation_admin
             Defaut_form.Defaut_counter.Text = i.ToString() + " enregistrement(s) trouvée(s)"
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 End Class

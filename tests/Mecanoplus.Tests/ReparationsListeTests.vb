@@ -50,6 +50,29 @@ Public Class ReparationsListeTests
             End Sub)
     End Sub
 
+    ' A query that fails (the table is missing for a while) leaves the connection closed, so the
+    ' next filter runs: after the opening of the list, then after the plate filter.
+    <Fact>
+    Public Sub RequeteEnEchec_LesFiltresSuivantsFonctionnent()
+        Run(Sub()
+                Dim liste = ListeDesReparations()
+                liste.Close()
+                Sql("ALTER TABLE activites RENAME TO activites_anciennes")
+                Forms.Defaut_form.Button_reparations.PerformClick()
+                liste = Forms.Reparation_admin
+                Sql("ALTER TABLE activites_anciennes RENAME TO activites")
+                liste.filtre_immat.Text = "-b-"
+                Assert.Equal({"222-B-6"}, Plaques(liste))
+
+                Sql("ALTER TABLE activites RENAME TO activites_anciennes")
+                liste.filtre_immat.Text = "-a-"
+                Sql("ALTER TABLE activites_anciennes RENAME TO activites")
+                liste.filtre_date.Value = sixMois
+                Assert.Equal({"111-A-1", "222-B-6", "333-A-1"}, Plaques(liste))
+            End Sub)
+        Assert.All(Messages, Sub(m) Assert.Contains("no such table", m))
+    End Sub
+
     <Fact>
     Public Sub DoubleClic_AfficheLaReparationPuisUneAutre()
         Run(Sub()
