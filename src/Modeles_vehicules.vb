@@ -14,6 +14,7 @@ Public Class Modeles_vehicules
     Private Sub affichage_bouttons_add()
         Modeles_vehicules_setting.Button_update.Visible = False
         Modeles_vehicules_setting.Button_supprimer.Visible = False
+        Modeles_vehicules_setting.Button_ajouter.Visible = True
         Modeles_vehicules_setting.ComboBox_marque.Visible = True
         Modeles_vehicules_setting.Label_id.Visible = False
         Modeles_vehicules_setting.TextBox_id.Visible = False
@@ -59,8 +60,8 @@ Public Class Modeles_vehicules
         'Pour marque
         Dim marqueColumn As DataGridViewColumn = DataGridView_modeles_vhl.Columns("Marque")
         ' Sorting needs a grid column named Marque. It runs after the Try block, once the grid is
-        ' bound.
-        DataGridView_modeles_vhl.Sort(marqueColumn, ListSortDirection.Ascending)
+        ' bound; when the query failed there is no such column and nothing is sorted.
+        If marqueColumn IsNot Nothing Then DataGridView_modeles_vhl.Sort(marqueColumn, ListSortDirection.Ascending)
     End Sub
 
     ' Filtre marques dans la liste
@@ -98,8 +99,8 @@ Public Class Modeles_vehicules
         ' Filtre les données du DataGridView en fonction de la marque sélectionnée
         Dim dataView As DataView = CType(DataGridView_modeles_vhl.DataSource, DataTable).DefaultView
         ' Single quotes are doubled so that a brand containing an apostrophe stays inside the
-        ' RowFilter string literal instead of ending it.
-        dataView.RowFilter = $"Marque = '{selectedMarque.Replace("'", "''")}'"
+        ' RowFilter string literal instead of ending it. The empty option shows every brand again.
+        dataView.RowFilter = If(selectedMarque = "", "", $"Marque = '{selectedMarque.Replace("'", "''")}'")
     End Sub
 
     ' Double clic pour ouvrir le modèle dans le formulaire de réglage
@@ -120,18 +121,20 @@ Public Class Modeles_vehicules
                 Modeles_vehicules_setting.TextBox_modele.Text = modele
                 Modeles_vehicules_setting.TextBox_datestart.Text = date_start
                 Modeles_vehicules_setting.TextBox_dateend.Text = date_end
+
+                ' Affichage des boutons d'update, une fois la ligne chargée
+                affichage_bouttons_update()
             End If
         Catch ex As Exception
             MsgBox("Erreur: " & ex.Message)
         End Try
-
-        ' Affichage des boutons d'update
-        affichage_bouttons_update()
     End Sub
 
     ' Affichage des bouttons d'update
     Private Sub affichage_bouttons_update()
         Modeles_vehicules_setting.Button_ajouter.Visible = False
+        Modeles_vehicules_setting.Button_update.Visible = True
+        Modeles_vehicules_setting.Button_supprimer.Visible = True
         Modeles_vehicules_setting.ComboBox_marque.Visible = False
         Modeles_vehicules_setting.Label_id.Visible = False
         Modeles_vehicules_setting.TextBox_id.Visible = False

@@ -125,6 +125,8 @@ Public Class Modeles_vehicules_setting
 
         Catch ex As Exception
             MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+        Finally
+            con.Close()
         End Try
         ' Runs on No, on success and after an error alike, so the form always closes.
         Me.Close()
@@ -151,6 +153,8 @@ Public Class Modeles_vehicules_setting
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
         Me.Close()
 

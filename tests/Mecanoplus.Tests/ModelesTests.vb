@@ -24,7 +24,40 @@ Public Class ModelesTests
                 Assert.Equal({"", "Renault", "Peugeot"}, liste.ComboBox_filtre_marque.Items.Cast(Of String)())
                 liste.ComboBox_filtre_marque.SelectedItem = "Renault"
                 Assert.Equal({"Renault Clio", "Renault Megane"}, Modeles(liste))
+                liste.ComboBox_filtre_marque.SelectedItem = ""
+                Assert.Equal(3, Modeles(liste).Length)
             End Sub)
+    End Sub
+
+    ' The model window opened to add, then a row double-clicked: it offers update and delete.
+    <Fact>
+    Public Sub AjoutPuisDoubleClic_PasseEnModification()
+        Run(Sub()
+                Dim liste = ListeDesModeles("Admin")
+                liste.Button_piece_add.PerformClick()
+                DoubleCliquer(liste, 1)
+                Dim fiche As Mecano_plus.Modeles_vehicules_setting = Forms.Modeles_vehicules_setting
+                Assert.Equal("Clio", fiche.TextBox_modele.Text)
+                Assert.Equal({True, True, False}, {fiche.Button_update.Visible, fiche.Button_supprimer.Visible, fiche.Button_ajouter.Visible})
+            End Sub)
+    End Sub
+
+    ' A data file without the models table: the error is shown and the screen opens empty.
+    <Fact>
+    Public Sub TableAbsente_ErreurSansPlantage()
+        Run(Sub()
+                Dim liste = ListeDesModeles("Admin")
+                liste.Close()
+                Sql("ALTER TABLE modeles_vhl RENAME TO modeles_anciens")
+                Try
+                    Forms.Defaut_form.Button_modeles.PerformClick()
+                Finally
+                    Sql("ALTER TABLE modeles_anciens RENAME TO modeles_vhl")
+                End Try
+                Forms.Modeles_vehicules.Button_refresh.PerformClick()
+                Assert.Equal(3, Modeles(Forms.Modeles_vehicules).Length)
+            End Sub)
+        Assert.Contains("no such table", Messages(0))
     End Sub
 
     <Fact>
