@@ -21,6 +21,8 @@ Module askuser1
         Catch ex As Exception
             MsgBox("Une erreur est survenu lors de la connexion à votre compte. Réessayez ! " + vbCrLf + ex.Message)
 
+        Finally
+            con.Close()
         End Try
         Return False
     End Function

@@ -8,17 +8,20 @@ Public Class users_admin
 
         '======rempli les infos du User controll ======================================================================================================================
         con.Open()
-        Dim nom_prenom As String = "SELECT DISTINCT [nom_prenom] FROM [users]"
-        Using cmd As New OleDbCommand(nom_prenom, con)
-            Using dr As OleDbDataReader = cmd.ExecuteReader()
-                ComboBox_recherche_user.Items.Clear()
+        Try
+            Dim nom_prenom As String = "SELECT DISTINCT [nom_prenom] FROM [users]"
+            Using cmd As New OleDbCommand(nom_prenom, con)
+                Using dr As OleDbDataReader = cmd.ExecuteReader()
+                    ComboBox_recherche_user.Items.Clear()
 
-                While dr.Read()
-                    ComboBox_recherche_user.Items.Add(dr("nom_prenom").ToString())
-                End While
+                    While dr.Read()
+                        ComboBox_recherche_user.Items.Add(dr("nom_prenom").ToString())
+                    End While
+                End Using
             End Using
-        End Using
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Private Sub ComboBox_recherche_user_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_recherche_user.SelectedIndexChanged
@@ -32,7 +35,9 @@ Public Class users_admin
             '=================================== recherche par nom ou prenom ==============================================================================
             Query1 = "SELECT * FROM [users] WHERE [nom_prenom] LIKE @recherche"
             cmd4 = New OleDbCommand(Query1, con)
-            cmd4.Parameters.AddWithValue("@recherche", "%" & ComboBox_recherche_user.Text & "%")
+            ' The whole name picked in the list, so a name held inside another one finds only its
+            ' own user.
+            cmd4.Parameters.AddWithValue("@recherche", ComboBox_recherche_user.Text)
             DataA2 = New OleDbDataAdapter
             Ds2 = New DataTable
             DataA2.SelectCommand = cmd4
@@ -54,6 +59,8 @@ Public Class users_admin
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
     Sub nomprenomconcatener()
@@ -106,6 +113,8 @@ Public Class users_admin
         Catch ex As Exception
             trans.Rollback()
             MessageBox.Show("Error updating record: " & ex.Message)
+            ' The form stays open with what was typed.
+            Exit Sub
         Finally
             If con.State = ConnectionState.Open Then
                 con.Close()

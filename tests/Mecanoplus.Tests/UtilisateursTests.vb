@@ -4,7 +4,8 @@ Public Class UtilisateursTests
         Reset("Admin")
         Sql("DELETE FROM users WHERE id <> 1")
         Sql("UPDATE users SET Nom = 'Admin', [Prénom] = 'Garage', nom_prenom = 'Admin,Garage', login = 'admin', mdp = 'admin', role = 'Admin' WHERE id = 1")
-        Sql("INSERT INTO users (id, Nom, [Prénom], nom_prenom, login, mdp, role) VALUES (2, 'Martin', 'Paul', 'Martin,Paul', 'paul', 'secret', 'User')")
+        ' A second Martin whose full name holds the first one's: picking Paul shows Paul.
+        Sql("INSERT INTO users (id, Nom, [Prénom], nom_prenom, login, mdp, role) VALUES (2, 'Martin', 'Paul', 'Martin,Paul', 'paul', 'secret', 'User'), (3, 'Martin', 'Paula', 'Martin,Paula', 'paula', 'autre', 'User')")
         Forms.Defaut_form.Show()
         Forms.Defaut_form.Button_users.PerformClick()
         Dim ecran As Mecano_plus.users_admin = Forms.users_admin
@@ -16,7 +17,7 @@ Public Class UtilisateursTests
     Public Sub MiseAJour_PuisConnexionAvecLeNouveauMotDePasse()
         Run(Sub()
                 Dim ecran = CompteAdmin()
-                Assert.Equal({"Admin,Garage", "Martin,Paul"}, ecran.ComboBox_recherche_user.Items.Cast(Of String)())
+                Assert.Equal({"Admin,Garage", "Martin,Paul", "Martin,Paula"}, ecran.ComboBox_recherche_user.Items.Cast(Of String)())
                 Assert.Equal({"2", "Martin", "Paul", "paul", "secret", "User"}, {ecran.TextBox_id.Text, ecran.TextBox_Nom.Text, ecran.TextBox_Prénom.Text, ecran.TextBox_login.Text, ecran.TextBox_mdp.Text, ecran.ComboBox_role.Text})
                 ecran.TextBox_Nom.Text = "Durand"
                 ecran.TextBox_mdp.Text = "nouveau"
