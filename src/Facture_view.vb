@@ -74,8 +74,8 @@ Public Class Facture_view
     ''' Sums the part prices and copies the totals, VAT and balance from reparation_new.
     ''' </summary>
     Private Sub CalculerSommePrixPieces()
-        ' Vérifier si le DataGridView contient au moins une ligne
-        If DataGridView_detail_facture.Rows.Count > 0 Then
+        ' Vérifier que la liste des pièces a été chargée (elle peut être vide : main d'oeuvre seule)
+        If DataGridView_detail_facture.DataSource IsNot Nothing Then
             Dim sommePrixPiece As Decimal = 0
             'Calculer la somme des prix des pièces
             For Each row As DataGridViewRow In DataGridView_detail_facture.Rows
@@ -95,21 +95,20 @@ Public Class Facture_view
 
             'réinitialiser les champs prix total, prix piece changées, prix restant
             Label_factureview_total_TTC.Text = reparation_new.TextBox_total_ttc.Text
-            ' When parts exist, this replaces the balance set in Load from TextBox_reste with the
-            ' TTC balance.
+            ' This replaces the balance set in Load from TextBox_reste with the TTC balance.
             Label_factureview_reste.Text = reparation_new.TextBox_reste_ttc.Text
             Label_factureview_totalHT.Text = reparation_new.TextBox_total_ht.Text
             ' VAT is derived as the difference of the two totals, for example 1200 - 1000 gives
             ' 200.
             Label_factureview_total_TVA.Text = totalTtc - totalHt
-            Defaut_form.Defaut_counter.Text = " Prix Total (HT):" + totalTtc.ToString
+            Defaut_form.Defaut_counter.Text = " Prix Total (HT):" + totalHt.ToString
             Label_factureview_pieces.Text = sommePrixPiece
 
         Else
-            ' Aucune ligne n'est présente dans le DataGridView, réinitialiser les champs prix total et prix piece changée
+            ' La liste des pièces n'a pas pu être chargée, réinitialiser les champs prix total et prix piece changée
             Label_factureview_total_TTC.Text = "..."
-            ' With no parts, only the TTC total and the counter are reset. The pieces, HT and VAT
-            ' labels keep their designer value of 0.
+            ' When the parts could not be loaded, only the TTC total and the counter are reset. The
+            ' pieces, HT and VAT labels keep their designer value of 0.
             Defaut_form.Defaut_counter.Text = "..."
         End If
 
@@ -274,10 +273,9 @@ Public Class Facture_view
                 'imprimer a partir de pdf
                 ' Ouvrir le fichier PDF avec le lecteur PDF par défaut
                 Process.Start(saveFileDialog.FileName)
-                ' En option, vous pouvez également lancer l'impression automatique
-                Dim printDocument As New Drawing.Printing.PrintDocument()
-                printDocument.DocumentName = saveFileDialog.FileName
-                printDocument.Print()
+                ' En option, vous pouvez également lancer l'impression automatique : le lecteur PDF
+                ' par défaut imprime le fichier lui-même (verbe "print")
+                Process.Start(New ProcessStartInfo(saveFileDialog.FileName) With {.Verb = "print"})
             End If
 
         Catch ex As Exception

@@ -14,12 +14,26 @@ Public Class reparation_new
     Dim somme As Decimal = 0
 
     ''' <summary>
-    ''' Order matters here. maxid sets TextBox_id_facture, RemplirDataGridView_list_pieces filters
-    ''' the parts by that ID, CalculerSommePrixPieces reads the filled grid, and totalsomme reads
-    ''' the parts sum it writes.
+    ''' Order matters here. maxid sets TextBox_id_facture, the parts left under that ID are removed,
+    ''' RemplirDataGridView_list_pieces filters the parts by that ID, CalculerSommePrixPieces reads
+    ''' the filled grid, and totalsomme reads the parts sum it writes.
     ''' </summary>
     Private Sub reparation_new_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         maxid()
+        ' Part rows already stored under this not yet saved ID were left by a repair that was never
+        ' saved (Annuler, or the window closed), so they are removed before the parts are shown.
+        Try
+            test_con()
+            con.Open()
+            Using cmd As New OleDbCommand("DELETE FROM [Pieces_activite] WHERE [ID_facture] = @ID_facture", con)
+                cmd.Parameters.AddWithValue("@ID_facture", TextBox_id_facture.Text)
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+        Finally
+            con.Close()
+        End Try
         TextBox_immatriculation.Text = Defaut_form.Label_searchimmat_concatener.Text
         RemplirComboBoxMarque()
         comboboxnaturetravaux()
@@ -318,7 +332,7 @@ Public Class reparation_new
 
             ' The four-part sum is treated as the TTC amount and HT is derived from it. The Double
             ' is turned into text with the current culture when assigned to Text.
-            TextBox_total_ht.Text = ss - ss * My.Settings.tva
+            TextBox_total_ht.Text = Math.Round(ss / (1 + My.Settings.tva), 2)
             TextBox_total_ttc.Text = ss.ToString
         Else
             TextBox_total_ht.Text = "0"
@@ -340,12 +354,12 @@ Public Class reparation_new
         ' TTC is left as it was.
         If (Double.TryParse(TextBox_total_ttc.Text, d) AndAlso Double.TryParse(TextBox_reste.Text, aa) AndAlso Double.TryParse(TextBox_avance.Text, dd)) Then
 
-            ' Example: total TTC 120 and advance 20 give reste TTC 100, and reste 100 minus 100
-            ' times tva.
+            ' Example: total TTC 120 and advance 20 give reste TTC 100, and reste 100 divided by
+            ' 1 + tva (83,33 at 20 %).
             Dim s As Double = d - dd
             Dim ss As Double = s * My.Settings.tva
 
-            TextBox_reste.Text = s - s * My.Settings.tva
+            TextBox_reste.Text = Math.Round(s / (1 + My.Settings.tva), 2)
             TextBox_reste_ttc.Text = s.ToString
         Else
             TextBox_reste.Text = "0"
@@ -354,14 +368,14 @@ Public Class reparation_new
     End Sub
 
 
-    'PRIX HT= Prix TTC moins la TVA (taux des options, 20 % par défaut)
+    'PRIX HT= Prix TTC / (1 + TVA) (taux des options, 20 % par défaut), arrondi au centime
     Private Sub prixttc()
         Dim d As Double
         Dim a As Double
 
         If (Double.TryParse(TextBox_total_ttc.Text, d) AndAlso Double.TryParse(TextBox_total_ht.Text, a)) Then
 
-            Dim s As Double = d - d * My.Settings.tva
+            Dim s As Double = Math.Round(d / (1 + My.Settings.tva), 2)
 
             TextBox_total_ht.Text = s.ToString
         End If
@@ -443,7 +457,8 @@ Public Class reparation_new
             con.Open()
 
             ' Each part is stored at once, keyed by ID_facture, which is the not yet saved
-            ' activity ID from maxid. Button_annuler closes the form without touching these rows.
+            ' activity ID from maxid. If the repair is never saved, the next form's Load removes
+            ' these rows.
             Dim query As String = "INSERT INTO Pieces_activite (ID_facture, pieces, qte_piece, Prix_unit, Prix_piece, Fournisseur_piece) " &
             "VALUES (@ID, @piece, @qte, @PU, @prix_total, @fournisseur)"
 
@@ -977,14 +992,15 @@ Public Class reparation_new
 
         Catch ex As Exception
             MessageBox.Show("Une erreur s'est produite lors de l'ajout de données. Merci de réessayez !" & vbNewLine & ex.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try
-        ' These steps run after the Finally, so the main form's search fields are cleared and this
-        ' form closes even when the insert failed.
+        ' These steps run after the Finally, only when the insert succeeded: after an error the
+        ' form stays open with what was entered.
         Defaut_form.searchimmat_TBox_immat1.Text = ""
         Defaut_form.searchimmat_TBox_immat2.Text = ""
-        Defaut_form.searchimmat_ComboBox.SelectedItem = -1
+        Defaut_form.searchimmat_ComboBox.SelectedIndex = -1
         Me.Close()
     End Sub
 

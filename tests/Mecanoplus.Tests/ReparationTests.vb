@@ -57,7 +57,7 @@ Public Class ReparationTests
                 Assert.True(r.Button_valider.Visible)
                 Assert.True(r.DateTimePicker_date_cheque.Visible)
                 Assert.Equal("157,5", r.TextBox_total_ttc.Text)
-                Assert.Equal("126", r.TextBox_total_ht.Text)
+                Assert.Equal("131,25", r.TextBox_total_ht.Text)
 
                 r.Button_valider.PerformClick()
 
@@ -70,7 +70,7 @@ Public Class ReparationTests
                 Forms.Defaut_form.Button_recherche_immat.PerformClick()
                 Assert.Equal("2", Forms.reparation_new.TextBox_id_facture.Text)
             End Sub)
-        Assert.Equal("12345-A-6|Renault|Clio|120000|Mécanique|Admin,Garage|57,50|100|157,5|126|50|Chèque|Chèque n° 42|" & Date.Today.ToString("yyyy-MM-dd"),
+        Assert.Equal("12345-A-6|Renault|Clio|120000|Mécanique|Admin,Garage|57,50|100|157,5|131,25|50|Chèque|Chèque n° 42|" & Date.Today.ToString("yyyy-MM-dd"),
                      Sql("SELECT Immatriculation || '|' || [Marque véhicule] || '|' || [Modèle véhicule] || '|' || Km || '|' || [Nature des travaux] || '|' || [Personne en charge] || '|' || [Prix Pièces] || '|' || [Prix main d'oeuvre] || '|' || [Total TTC] || '|' || [Total  HT] || '|' || Avance || '|' || [Méthode de paiement] || '|' || [infos paiement] || '|' || date([Date d'entrée]) FROM activites WHERE ID = 1"))
         Assert.Equal(2L, Sql("SELECT COUNT(*) FROM Pieces_activite WHERE ID_facture = '000001'"))
     End Sub
@@ -128,8 +128,8 @@ Public Class ReparationTests
                 Dim r = NouvelleReparation()
                 Settings.tva = 0.1
                 RemplirEtAllerALaFacturation(r)
-                Assert.Equal("141,75", r.TextBox_total_ht.Text)
-                Assert.Equal("96,75", r.TextBox_reste.Text)
+                Assert.Equal("143,18", r.TextBox_total_ht.Text)
+                Assert.Equal("97,73", r.TextBox_reste.Text)
                 r.Button_pdf.PerformClick()
 
                 Dim f As Mecano_plus.Facture_view = Forms.Facture_view
@@ -138,8 +138,8 @@ Public Class ReparationTests
                 Assert.Equal(2, f.DataGridView_detail_facture.Rows.Count)
                 Assert.Equal("57,50", f.Label_factureview_pieces.Text)
                 Assert.Equal("157,5", f.Label_factureview_total_TTC.Text)
-                Assert.Equal("141,75", f.Label_factureview_totalHT.Text)
-                Assert.Equal("15,75", f.Label_factureview_total_TVA.Text)
+                Assert.Equal("143,18", f.Label_factureview_totalHT.Text)
+                Assert.Equal("14,32", f.Label_factureview_total_TVA.Text)
                 Assert.Equal("107,5", f.Label_factureview_reste.Text)
 
                 ' The invoice window stays open while repair 1 is saved and repair 2 is made.
@@ -155,6 +155,60 @@ Public Class ReparationTests
                 Assert.True(f.IsDisposed)
                 Assert.Equal("Facture N° 2", Forms.Facture_view.Label_facture_titre.Text)
                 Assert.Equal({"Filtre à air/Mann 40"}, Lignes(Forms.Facture_view.DataGridView_detail_facture, "pieces", "Prix_piece"))
+            End Sub)
+    End Sub
+
+    ' Parts added to a repair that is then cancelled are not those of the next repair.
+    <Fact>
+    Public Sub Annuler_LesPiecesNePassentPasALaReparationSuivante()
+        Run(Sub()
+                Dim r = NouvelleReparation()
+                AllerAuxPieces(r)
+                AjouterPiece(r, "Filtre à huile", "3", "12,50")
+                r.Button_annuler.PerformClick()
+
+                Forms.Defaut_form.Button_recherche_immat.PerformClick()
+                Dim r2 As Mecano_plus.reparation_new = Forms.reparation_new
+                Assert.Equal("000001", r2.TextBox_id_facture.Text)
+                Assert.Empty(Lignes(r2.DataGridView_list_pieces, "pieces"))
+            End Sub)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM Pieces_activite"))
+    End Sub
+
+    ' With no payment method the insert fails: the error is shown and the repair stays open.
+    <Fact>
+    Public Sub EnregistrementEnEchec_LaReparationResteOuverte()
+        Run(Sub()
+                Dim r = NouvelleReparation()
+                r.ComboBox_Marque_vhl.SelectedItem = "Renault"
+                r.ComboBox_modele_vhl.SelectedItem = "Clio"
+                r.TextBox_km.Text = "120000"
+                r.ComboBox_nature_travaux.SelectedItem = "Mécanique"
+                r.ComboBox_owner.SelectedItem = "Admin,Garage"
+                AllerAuxPieces(r)
+                r.Button_suivant.PerformClick()
+                r.Button_valider.PerformClick()
+                Assert.False(r.IsDisposed)
+                Assert.Equal("120000", r.TextBox_km.Text)
+                Assert.Equal("12345", Forms.Defaut_form.searchimmat_TBox_immat1.Text)
+            End Sub)
+        Assert.StartsWith("Une erreur s'est produite lors de l'ajout de données.", Messages.Single())
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM activites"))
+    End Sub
+
+    ' Labour alone, no part: the invoice still shows the totals, HT being TTC / 1,2.
+    <Fact>
+    Public Sub Facture_MainDOeuvreSeule_MontreLesTotaux()
+        Run(Sub()
+                Dim r = NouvelleReparation()
+                AllerAuxPieces(r)
+                r.Button_suivant.PerformClick()
+                r.TextBox_prix_mo.Text = "120"
+                Assert.Equal("100", r.TextBox_total_ht.Text)
+                r.Button_pdf.PerformClick()
+
+                Dim f As Mecano_plus.Facture_view = Forms.Facture_view
+                Assert.Equal({"120", "100", "20", "0"}, {f.Label_factureview_total_TTC.Text, f.Label_factureview_totalHT.Text, f.Label_factureview_total_TVA.Text, f.Label_factureview_pieces.Text})
             End Sub)
     End Sub
 
