@@ -6,7 +6,11 @@ Public Class Options_app
     Private Sub Parametres_app_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
         Dim tester As Boolean = My.Settings.AddToStartup
+        ' Set without its handler, so opening the screen neither writes the registry nor shows the
+        ' message again.
+        RemoveHandler CheckBox_autorun.CheckedChanged, AddressOf CheckBox_autorun_CheckedChanged
         CheckBox_autorun.Checked = My.Settings.AddToStartup
+        AddHandler CheckBox_autorun.CheckedChanged, AddressOf CheckBox_autorun_CheckedChanged
         ComboBox_date_period.Text = My.Settings.date_period
         'les autres onglets
         TextBox_parentfile.Text = Application.StartupPath
@@ -54,6 +58,7 @@ Public Class Options_app
             key.SetValue(My.Application.Info.AssemblyName, executablePath)
             My.Settings.AddToStartup = True
         End If
+        key.Close()
         MsgBox("L'application va démarrer automatiquement lors du prochain démarrage de Windows. ", vbInformation)
     End Sub
 
@@ -64,6 +69,7 @@ Public Class Options_app
             key.DeleteValue(My.Application.Info.AssemblyName)
             My.Settings.AddToStartup = False
         End If
+        key.Close()
         MsgBox("L'application a été supprimée du démarrage automatique de Windows. ", vbInformation)
     End Sub
 #End Region
@@ -72,12 +78,15 @@ Public Class Options_app
 #Region "Fermer la fenetre"
     Private Sub TextBox_company_adress_Leave(sender As Object, e As EventArgs) Handles TextBox_company_adress.Leave
         con.Open()
-        Dim requete As String = "UPDATE [options_app] SET [Company_adress] = @Company_adress"
-        Using commande As New System.Data.OleDb.OleDbCommand(requete, con)
-            commande.Parameters.AddWithValue("@Company_adress", TextBox_company_adress.Text)
-            commande.ExecuteNonQuery()
+        Try
+            Dim requete As String = "UPDATE [options_app] SET [Company_adress] = @Company_adress"
+            Using commande As New System.Data.OleDb.OleDbCommand(requete, con)
+                commande.Parameters.AddWithValue("@Company_adress", TextBox_company_adress.Text)
+                commande.ExecuteNonQuery()
+            End Using
+        Finally
             con.Close()
-        End Using
+        End Try
         My.Settings.company_adress = TextBox_company_adress.Text
         My.Settings.Save()
     End Sub
@@ -121,6 +130,8 @@ Public Class Options_app
             My.Settings.Save()
         Catch ex As Exception
             MsgBox("Erreur" & vbNewLine & ex.Message)
+            ' The success message and the closing below follow a save that went through only.
+            Exit Sub
         End Try
         MsgBox("Les données ont été enregistrées avec succès")
         Me.Close()
@@ -133,12 +144,15 @@ Public Class Options_app
 
     Private Sub TextBox_company_tel_TextChanged(sender As Object, e As EventArgs) Handles TextBox_company_tel.TextChanged
         con.Open()
-        Dim requete As String = "UPDATE [options_app] SET [Company_tel] = @Company_tel"
-        Using commande As New System.Data.OleDb.OleDbCommand(requete, con)
-            commande.Parameters.AddWithValue("@Company_tel", TextBox_company_tel.Text)
-            commande.ExecuteNonQuery()
+        Try
+            Dim requete As String = "UPDATE [options_app] SET [Company_tel] = @Company_tel"
+            Using commande As New System.Data.OleDb.OleDbCommand(requete, con)
+                commande.Parameters.AddWithValue("@Company_tel", TextBox_company_tel.Text)
+                commande.ExecuteNonQuery()
+            End Using
+        Finally
             con.Close()
-        End Using
+        End Try
         My.Settings.company_tel = TextBox_company_tel.Text
         My.Settings.Save()
     End Sub
@@ -279,8 +293,10 @@ Public Class Options_app
 
 
                 ' Sauvegarder l'image redimensionnée dans le dossier de l'application
+                ' Saved in the chosen file's own format (PNG or JPEG), as its extension says.
                 Dim savePath As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "logo_perso" & IO.Path.GetExtension(fichierLogo))
-                resizedImage.Save(savePath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                resizedImage.Save(savePath, imageSource.RawFormat)
+                imageSource.Dispose()
 
                 ' Mettre à jour le PictureBox avec l'image redimensionnée
                 PictureBox_logo.Image = resizedImage
@@ -330,14 +346,17 @@ Public Class Options_app
     Private Sub TextBox_company_name_Leave(sender As Object, e As EventArgs) Handles TextBox_company_name.Leave
         test_con()
         con.Open()
-        Dim requete As String = "UPDATE [options_app] SET [Company_name] = @Company_name"
-        Using commande As New System.Data.OleDb.OleDbCommand(requete, con)
-            commande.Parameters.AddWithValue("@Company_name", TextBox_company_name.Text)
-            commande.ExecuteNonQuery()
-            My.Settings.company_name = TextBox_company_name.Text
-            My.Settings.Save()
+        Try
+            Dim requete As String = "UPDATE [options_app] SET [Company_name] = @Company_name"
+            Using commande As New System.Data.OleDb.OleDbCommand(requete, con)
+                commande.Parameters.AddWithValue("@Company_name", TextBox_company_name.Text)
+                commande.ExecuteNonQuery()
+                My.Settings.company_name = TextBox_company_name.Text
+                My.Settings.Save()
+            End Using
+        Finally
             con.Close()
-        End Using
+        End Try
 
     End Sub
 
@@ -348,8 +367,12 @@ Public Class Options_app
     End Sub
 
     Private Sub TextBox_tx_tva_Leave(sender As Object, e As EventArgs) Handles TextBox_tx_tva.Leave
-        My.Settings.tva = CDbl(TextBox_tx_tva.Text)
-        My.Settings.Save()
+        Try
+            My.Settings.tva = CDbl(TextBox_tx_tva.Text)
+            My.Settings.Save()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub Button_colorMap_Click(sender As Object, e As EventArgs) Handles Button_colorMap.Click

@@ -32,6 +32,24 @@ Public Class OptionsTests
         Assert.Equal("Garage du Centre", Sql("SELECT Company_name FROM options_app"))
     End Sub
 
+    ' A rate that is not a number: leaving the box says so, and Valider shows the error alone,
+    ' saves nothing and keeps the screen open.
+    <Fact>
+    Public Sub TauxDeTvaNonNumerique_SignaleSansEnregistrer()
+        Run(Sub()
+                Dim o = Options("Admin")
+                o.TextBox_tx_tva.Text = "abc"
+                Declencher(o.TextBox_tx_tva, "OnLeave", EventArgs.Empty)
+                Assert.Equal(0.2, Settings.tva)
+                o.Button_options_valider.PerformClick()
+                Assert.False(o.IsDisposed)
+            End Sub)
+        Assert.Equal(2, Messages.Count)
+        Assert.StartsWith("Erreur" & vbNewLine, Messages(1))
+        Settings.Reload()
+        Assert.Equal(0.2, Settings.tva)
+    End Sub
+
     <Fact>
     Public Sub RoleUser_SocieteEnLectureSeule()
         Run(Sub()
@@ -69,15 +87,16 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub DemarrageAutomatique_AjouteEtRetire()
-        Dim cle = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        ' The key is read afresh each time: the program closes its own after each change.
+        Dim cle = Function() Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
         Run(Sub()
                 Dim o = Options("Admin")
                 o.Button_option_startup.PerformClick()
                 o.CheckBox_autorun.Checked = True
-                Assert.EndsWith(".exe", CStr(cle.GetValue("Mecanoplus")))
+                Assert.EndsWith(".exe", CStr(cle().GetValue("Mecanoplus")))
                 Assert.True(Settings.AddToStartup)
                 o.CheckBox_autorun.Checked = False
-                Assert.Null(cle.GetValue("Mecanoplus"))
+                Assert.Null(cle().GetValue("Mecanoplus"))
                 Assert.False(Settings.AddToStartup)
             End Sub)
         Assert.Equal({Mecano_plus.ADDSTARTUPOK, Mecano_plus.REMOVESTARTUPOK}, Messages)

@@ -241,6 +241,7 @@ Public Class ReparationTests
                 options.TextBox_company_name.Text = "Garage du Centre"
                 options.Button_options_valider.PerformClick()
                 Assert.True(IO.File.Exists(Settings.logo_facture))
+                Assert.Equal(Drawing.Imaging.ImageFormat.Png.Guid, Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Settings.logo_facture))).RawFormat.Guid)
                 r.Button_pdf.PerformClick()
                 Fichiers.Enqueue(pdf2)
                 Forms.Facture_view.Button_pdf.PerformClick()
