@@ -48,12 +48,7 @@ Public Class ModelesTests
         Run(Sub()
                 Dim liste = ListeDesModeles("Admin")
                 liste.Close()
-                Sql("ALTER TABLE modeles_vhl RENAME TO modeles_anciens")
-                Try
-                    Forms.Defaut_form.Button_modeles.PerformClick()
-                Finally
-                    Sql("ALTER TABLE modeles_anciens RENAME TO modeles_vhl")
-                End Try
+                SansLaTable("modeles_vhl", Sub() Forms.Defaut_form.Button_modeles.PerformClick())
                 Forms.Modeles_vehicules.Button_refresh.PerformClick()
                 Assert.Equal(3, Modeles(Forms.Modeles_vehicules).Length)
             End Sub)

@@ -57,16 +57,12 @@ Public Class ReparationsListeTests
         Run(Sub()
                 Dim liste = ListeDesReparations()
                 liste.Close()
-                Sql("ALTER TABLE activites RENAME TO activites_anciennes")
-                Forms.Defaut_form.Button_reparations.PerformClick()
+                SansLaTable("activites", Sub() Forms.Defaut_form.Button_reparations.PerformClick())
                 liste = Forms.Reparation_admin
-                Sql("ALTER TABLE activites_anciennes RENAME TO activites")
                 liste.filtre_immat.Text = "-b-"
                 Assert.Equal({"222-B-6"}, Plaques(liste))
 
-                Sql("ALTER TABLE activites RENAME TO activites_anciennes")
-                liste.filtre_immat.Text = "-a-"
-                Sql("ALTER TABLE activites_anciennes RENAME TO activites")
+                SansLaTable("activites", Sub() liste.filtre_immat.Text = "-a-")
                 liste.filtre_date.Value = sixMois
                 Assert.Equal({"111-A-1", "222-B-6", "333-A-1"}, Plaques(liste))
             End Sub)

@@ -85,6 +85,16 @@ Public Module Ui
         End Using
     End Function
 
+    ''' <summary>Runs the action while the table is missing from the data file (renamed, then named back).</summary>
+    Public Sub SansLaTable(table As String, action As Action)
+        Sql("ALTER TABLE [" & table & "] RENAME TO [" & table & "_absente]")
+        Try
+            action()
+        Finally
+            Sql("ALTER TABLE [" & table & "_absente] RENAME TO [" & table & "]")
+        End Try
+    End Sub
+
     ''' <summary>Types the text into the box, key by key, as a user does.</summary>
     Public Sub Taper(boite As TextBox, texte As String)
         For Each c As Char In texte
