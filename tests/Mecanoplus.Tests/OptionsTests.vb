@@ -87,8 +87,10 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub DemarrageAutomatique_AjouteEtRetire()
-        ' The key is read afresh each time: the program closes its own after each change.
+        ' The key is read afresh each time: the program closes its own after each change. It is made
+        ' first, as it always exists on Windows, while Mono's registry lacks it on a new machine.
         Dim cle = Function() Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        cle().Close()
         Run(Sub()
                 Dim o = Options("Admin")
                 o.Button_option_startup.PerformClick()
