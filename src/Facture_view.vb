@@ -228,21 +228,21 @@ Public Class Facture_view
                 document.Add(lineBreak3)
 
                 ' Create a table for the amounts
-                Dim detailsTable2 As New PdfPTable(2)
-                detailsTable2.SetWidths({1, 1})
+                Dim amountsTable As New PdfPTable(2)
+                amountsTable.SetWidths({1, 1})
                 ' Add cells with borders
-                AddCellWithBorder(detailsTable2, Label_prix_pieces.Text, Label_factureview_pieces.Text + " dh", font)
-                AddCellWithBorder(detailsTable2, Label_remorquage.Text, Label_factureview_remorquage.Text + " dh", font)
-                AddCellWithBorder(detailsTable2, Label_main_oeuvre.Text, Label_factureview_MO.Text + " dh", font)
-                AddCellWithBorder(detailsTable2, Label_autresfrais.Text, Label_factureview_autrefrais.Text + " dh", font)
-                AddCellWithBorder(detailsTable2, Label_total.Text, Label_factureview_total_TTC.Text + " dh", font)
-                AddCellWithBorder(detailsTable2, Label_total_HT.Text, Label_factureview_totalHT.Text + " dh", font)
-                AddCellWithBorder(detailsTable2, Label_total_TVA.Text, Label_factureview_total_TVA.Text + " dh", font)
-                AddCellWithBorder(detailsTable2, Label_avance.Text, Label_factureview_avance.Text + " dh", font)
-                AddCellWithBorder(detailsTable2, Label_reste.Text, Label_factureview_reste.Text + " dh", font)
+                AddCellWithBorder(amountsTable, Label_prix_pieces.Text, Label_factureview_pieces.Text + " dh", font)
+                AddCellWithBorder(amountsTable, Label_remorquage.Text, Label_factureview_remorquage.Text + " dh", font)
+                AddCellWithBorder(amountsTable, Label_main_oeuvre.Text, Label_factureview_MO.Text + " dh", font)
+                AddCellWithBorder(amountsTable, Label_autresfrais.Text, Label_factureview_autrefrais.Text + " dh", font)
+                AddCellWithBorder(amountsTable, Label_total.Text, Label_factureview_total_TTC.Text + " dh", font)
+                AddCellWithBorder(amountsTable, Label_total_HT.Text, Label_factureview_totalHT.Text + " dh", font)
+                AddCellWithBorder(amountsTable, Label_total_TVA.Text, Label_factureview_total_TVA.Text + " dh", font)
+                AddCellWithBorder(amountsTable, Label_avance.Text, Label_factureview_avance.Text + " dh", font)
+                AddCellWithBorder(amountsTable, Label_reste.Text, Label_factureview_reste.Text + " dh", font)
 
                 ' Add the table to the document
-                document.Add(detailsTable2)
+                document.Add(amountsTable)
 
                 Dim lineBreak4 As New Phrase(vbNewLine + vbNewLine + vbNewLine + vbNewLine + vbNewLine, font)
                 document.Add(lineBreak4)
@@ -251,17 +251,17 @@ Public Class Facture_view
                 ' the contact block.
                 Dim separator As New pdf.draw.LineSeparator()
                 ' Add the separator to the document
-                Dim pageTextd As New Phrase()
-                pageTextd.Add(New Chunk(separator))
-                document.Add(pageTextd)
+                Dim separatorPhrase As New Phrase()
+                separatorPhrase.Add(New Chunk(separator))
+                document.Add(separatorPhrase)
 
                 'Ajouter l'adresse de contact de l'entreprise
                 Dim headerParagraph_cont As New Paragraph("Pour toutes questions ou informations complémentaires, nous vous invitons à nous contacter : ", font)
                 document.Add(headerParagraph_cont)
                 Dim lineBreak_cont As New Phrase(vbNewLine)
                 document.Add(lineBreak_cont)
-                Dim num As New Paragraph("  " & TextBox_company_name.Text, font)
-                document.Add(num)
+                Dim nom As New Paragraph("  " & TextBox_company_name.Text, font)
+                document.Add(nom)
                 Dim adresse As New Paragraph("  " & TextBox_company_adress.Text, font)
                 document.Add(adresse)
                 Dim tel As New Paragraph("  " & TextBox_company_tel.Text, font)

@@ -3,7 +3,7 @@ Public Class Options_app
 
 
 #Region "Chargement"
-    Private Sub Parametres_app_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Options_app_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
         Dim tester As Boolean = My.Settings.AddToStartup
         ' Set without its handler, so opening the screen neither writes the registry nor shows the

@@ -52,7 +52,7 @@ Public Class reparation_new
 
     'Si on est sur le dernier onglet, afficher un bouton enregistrer, sinon le cacher
 
-    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl_new_piece.SelectedIndexChanged
+    Private Sub TabControl_new_piece_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl_new_piece.SelectedIndexChanged
         ' The last page is the billing page. Saving and printing are offered only there.
         If TabControl_new_piece.SelectedIndex = TabControl_new_piece.TabCount - 1 Then
             Button_valider.Visible = True
@@ -153,9 +153,9 @@ Public Class reparation_new
         Try
             con.Open()
 
-            Dim durrequete1 As String = "SELECT DISTINCT [Méthode de paiement] FROM [Methode_de_paiement]"
+            Dim query As String = "SELECT DISTINCT [Méthode de paiement] FROM [Methode_de_paiement]"
 
-            Using cmd As New OleDbCommand(durrequete1, con)
+            Using cmd As New OleDbCommand(query, con)
                 Using reader As OleDbDataReader = cmd.ExecuteReader()
                     ComboBox_pay_method.Items.Clear()
                     While reader.Read()
@@ -177,9 +177,9 @@ Public Class reparation_new
         Try
             con.Open()
 
-            Dim durrequete3 As String = "SELECT DISTINCT [Nature des travaux] FROM [Nature des travaux]"
+            Dim query As String = "SELECT DISTINCT [Nature des travaux] FROM [Nature des travaux]"
 
-            Using cmd As New OleDbCommand(durrequete3, con)
+            Using cmd As New OleDbCommand(query, con)
                 Using reader As OleDbDataReader = cmd.ExecuteReader()
                     ComboBox_nature_travaux.Items.Clear()
                     While reader.Read()
@@ -199,9 +199,9 @@ Public Class reparation_new
     Private Sub comboboxtechname()
         Try
             con.Open()
-            Dim durrequete4 As String = "SELECT * FROM [users]"
+            Dim query As String = "SELECT * FROM [users]"
 
-            Using cmd As New OleDbCommand(durrequete4, con)
+            Using cmd As New OleDbCommand(query, con)
                 Using reader As OleDbDataReader = cmd.ExecuteReader()
 
                     ComboBox_owner.Items.Clear()
@@ -222,9 +222,9 @@ Public Class reparation_new
     Public Sub RemplircomboboxFournisseur()
         Try
             con.Open()
-            Dim durrequete4 As String = "SELECT * FROM [Fournisseurs]"
+            Dim query As String = "SELECT * FROM [Fournisseurs]"
 
-            Using cmd As New OleDbCommand(durrequete4, con)
+            Using cmd As New OleDbCommand(query, con)
                 Using reader As OleDbDataReader = cmd.ExecuteReader()
 
                     ComboBox_fournisseur.Items.Clear()

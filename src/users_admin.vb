@@ -9,8 +9,8 @@ Public Class users_admin
         '======rempli les infos du User controll ======================================================================================================================
         con.Open()
         Try
-            Dim nom_prenom As String = "SELECT DISTINCT [nom_prenom] FROM [users]"
-            Using cmd As New OleDbCommand(nom_prenom, con)
+            Dim query As String = "SELECT DISTINCT [nom_prenom] FROM [users]"
+            Using cmd As New OleDbCommand(query, con)
                 Using dr As OleDbDataReader = cmd.ExecuteReader()
                     ComboBox_recherche_user.Items.Clear()
 
@@ -27,23 +27,23 @@ Public Class users_admin
     Private Sub ComboBox_recherche_user_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_recherche_user.SelectedIndexChanged
         Try
             con.Open()
-            Dim cmd4 As OleDbCommand
-            Dim DataA2 As OleDbDataAdapter
-            Dim Ds2 As DataTable
+            Dim cmd As OleDbCommand
+            Dim adapter As OleDbDataAdapter
+            Dim table As DataTable
             Dim read As OleDbDataReader
-            Dim Query1 As String
+            Dim query As String
             '=================================== recherche par nom ou prenom ==============================================================================
-            Query1 = "SELECT * FROM [users] WHERE [nom_prenom] LIKE @recherche"
-            cmd4 = New OleDbCommand(Query1, con)
+            query = "SELECT * FROM [users] WHERE [nom_prenom] LIKE @recherche"
+            cmd = New OleDbCommand(query, con)
             ' The whole name picked in the list, so a name held inside another one finds only its
             ' own user.
-            cmd4.Parameters.AddWithValue("@recherche", ComboBox_recherche_user.Text)
-            DataA2 = New OleDbDataAdapter
-            Ds2 = New DataTable
-            DataA2.SelectCommand = cmd4
-            Ds2.Clear()
-            DataA2.Fill(Ds2)
-            read = cmd4.ExecuteReader
+            cmd.Parameters.AddWithValue("@recherche", ComboBox_recherche_user.Text)
+            adapter = New OleDbDataAdapter
+            table = New DataTable
+            adapter.SelectCommand = cmd
+            table.Clear()
+            adapter.Fill(table)
+            read = cmd.ExecuteReader
             While (read.Read)
 
                 TextBox_id.Text = read(0).ToString()
