@@ -3,7 +3,7 @@ Public Class Login_form
     Private Sub Login_form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         changecolor()
-        login_Label_appname.Text = Application.ProductName.ToString
+        login_Label_appname.Text = Application.ProductName
 
         If firstrun() = True Then
             Welcome.Show()
@@ -14,9 +14,9 @@ Public Class Login_form
 
     Private Sub Login_CheckBox_mdp_CheckedChanged(sender As Object, e As EventArgs) Handles Login_CheckBox_mdp.CheckedChanged
         If Login_CheckBox_mdp.Checked Then
-            Login_TBox_mdp.PasswordChar() = ""
+            Login_TBox_mdp.PasswordChar = ""
         Else
-            Login_TBox_mdp.PasswordChar() = "*"
+            Login_TBox_mdp.PasswordChar = "*"
         End If
     End Sub
 

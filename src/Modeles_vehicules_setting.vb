@@ -95,12 +95,6 @@ Public Class Modeles_vehicules_setting
         Try
             If MsgBox("Etes-vous sur de vouloir modifier cet enregistrement ? ", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
-                Dim update_id As String = TextBox_id.Text
-                Dim update_marque As String = TextBox_marque.Text
-                Dim update_modele As String = TextBox_modele.Text
-                Dim update_datestart As String = TextBox_datestart.Text
-                Dim update_dateend As String = TextBox_dateend.Text
-
                 ' Parameters are bound by position, so the ID must stay added last to match the
                 ' WHERE clause, whatever name it is given.
                 Dim query As String = "UPDATE [modeles_vhl] SET [Marque] = @Marque, [Modele] = @Modele, [Année de production] = @Datestart, [Fin de production] = @Dateend WHERE id = @id"
@@ -110,11 +104,11 @@ Public Class Modeles_vehicules_setting
 
                 Dim cmd As OleDbCommand = New OleDbCommand(query, con)
 
-                cmd.Parameters.AddWithValue("@Marque", update_marque)
-                cmd.Parameters.AddWithValue("@Modele", update_modele)
-                cmd.Parameters.AddWithValue("@Datestart", update_datestart)
-                cmd.Parameters.AddWithValue("@Dateend", update_dateend)
-                cmd.Parameters.AddWithValue("@i", update_id)
+                cmd.Parameters.AddWithValue("@Marque", TextBox_marque.Text)
+                cmd.Parameters.AddWithValue("@Modele", TextBox_modele.Text)
+                cmd.Parameters.AddWithValue("@Datestart", TextBox_datestart.Text)
+                cmd.Parameters.AddWithValue("@Dateend", TextBox_dateend.Text)
+                cmd.Parameters.AddWithValue("@i", TextBox_id.Text)
 
                 cmd.ExecuteNonQuery()
 

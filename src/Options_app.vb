@@ -5,7 +5,6 @@ Public Class Options_app
 #Region "Chargement"
     Private Sub Options_app_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
-        Dim tester As Boolean = My.Settings.AddToStartup
         ' Set without its handler, so opening the screen neither writes the registry nor shows the
         ' message again.
         RemoveHandler CheckBox_autorun.CheckedChanged, AddressOf CheckBox_autorun_CheckedChanged
@@ -252,7 +251,7 @@ Public Class Options_app
             Dim selectedFilePath As String = openFileDialog.FileName
             ' Mettre à jour le TextBox pour afficher le nouveau chemin
             TextBox_datasource.Text = selectedFilePath
-            My.Settings.datasource = TextBox_datasource.Text.ToString()
+            My.Settings.datasource = TextBox_datasource.Text
             ' Enregistrer le nouveau chemin dans My Settings
             My.Settings.Save()
             MsgBox("le nouveau fichier est sauvegradé avec succès! ")

@@ -136,12 +136,12 @@ Public Class Pieces_gestion
                 Dim L5 As String = DataGridView_pieces.Rows(e.RowIndex).Cells("L5").Value.ToString()
 
                 piece_modification.Show()
-                piece_modification.TextBox_id.Text = Convert.ToInt32(DataGridView_pieces.Rows(e.RowIndex).Cells("ID").Value)
-                piece_modification.TextBox_L1.Text = DataGridView_pieces.Rows(e.RowIndex).Cells("L1").Value.ToString()
-                piece_modification.TextBox_L2.Text = DataGridView_pieces.Rows(e.RowIndex).Cells("L2").Value.ToString()
-                piece_modification.TextBox_L3.Text = DataGridView_pieces.Rows(e.RowIndex).Cells("L3").Value.ToString()
-                piece_modification.TextBox_L4.Text = DataGridView_pieces.Rows(e.RowIndex).Cells("L4").Value.ToString()
-                piece_modification.TextBox_L5.Text = DataGridView_pieces.Rows(e.RowIndex).Cells("L5").Value.ToString()
+                piece_modification.TextBox_id.Text = ID
+                piece_modification.TextBox_L1.Text = L1
+                piece_modification.TextBox_L2.Text = L2
+                piece_modification.TextBox_L3.Text = L3
+                piece_modification.TextBox_L4.Text = L4
+                piece_modification.TextBox_L5.Text = L5
 
             End If
         Catch ex As Exception

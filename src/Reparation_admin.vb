@@ -122,7 +122,7 @@ Public Class Reparation_admin
             Dim command = New OleDbCommand("select * from [activites] where [Immatriculation] like ?", con)
             ' An empty box gives "%%", matching every non-null plate; a typed % or _ also acts as
             ' a wildcard.
-            command.Parameters.AddWithValue("?", "%" & filtre_immat.Text.ToString & "%")
+            command.Parameters.AddWithValue("?", "%" & filtre_immat.Text & "%")
             Dim adapter As New OleDbDataAdapter
             Dim table As New DataTable()
             adapter.SelectCommand = command

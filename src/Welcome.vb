@@ -60,7 +60,7 @@ Public Class Welcome
             Dim fichierSelectionne As String = OfdSource.FileName
             TextBox_datasource.Text = fichierSelectionne
             'Stock la nouvelle source de données
-            My.Settings.datasource = TextBox_datasource.Text.ToString
+            My.Settings.datasource = TextBox_datasource.Text
             ' Saved at once, so Annuler does not undo the new data file.
             My.Settings.Save()
             MsgBox("le nouveau fichier est sauvegradé avec succès! ")

@@ -5,12 +5,6 @@ Public Class piece_modification
     Private Sub Button_modifier_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_modifier.Click
         Try
             If MsgBox("Etes-vous sur de vouloir modifier cet enregistrement ? ", MsgBoxStyle.YesNo) = vbYes Then
-                Dim strl1 As String = TextBox_L1.Text
-                Dim strl2 As String = TextBox_L2.Text
-                Dim strl3 As String = TextBox_L3.Text
-                Dim strl4 As String = TextBox_L4.Text
-                Dim strl5 As String = TextBox_L5.Text
-                Dim strid As String = TextBox_id.Text
                 'requete mise a jour 
                 Dim query As String = "UPDATE [Pieces_list] SET [L1] = @L1, [L2] = @L2, [L3] = @L3, [L4] = @L4, [L5] = @L5 WHERE id = @id"
                 'teste de la connection
@@ -20,12 +14,12 @@ Public Class piece_modification
                 ' OLE DB binds parameters by position and ignores their names, so these
                 ' AddWithValue calls must keep the order of the placeholders in the query, with
                 ' @id last.
-                command.Parameters.AddWithValue("@L1", strl1)
-                command.Parameters.AddWithValue("@L2", strl2)
-                command.Parameters.AddWithValue("@L3", strl3)
-                command.Parameters.AddWithValue("@L4", strl4)
-                command.Parameters.AddWithValue("@L5", strl5)
-                command.Parameters.AddWithValue("@id", strid)
+                command.Parameters.AddWithValue("@L1", TextBox_L1.Text)
+                command.Parameters.AddWithValue("@L2", TextBox_L2.Text)
+                command.Parameters.AddWithValue("@L3", TextBox_L3.Text)
+                command.Parameters.AddWithValue("@L4", TextBox_L4.Text)
+                command.Parameters.AddWithValue("@L5", TextBox_L5.Text)
+                command.Parameters.AddWithValue("@id", TextBox_id.Text)
                 command.ExecuteNonQuery()
                 con.Close()
                 ' The parts list is refreshed only after the update has run without error.
@@ -42,13 +36,12 @@ Public Class piece_modification
     Private Sub Button_supprimer_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_supprimer.Click
         Try
             If MsgBox("Etes-vous sûr de vouloir supprimer l'enregistrement sélectionné ? ", MsgBoxStyle.YesNo) = vbYes Then
-                Dim strid As String = TextBox_id.Text
                 Dim query As String = "DELETE FROM [Pieces_list] WHERE id = @id"
                 'teste de la connection
                 test_con()
                 con.Open()
                 Dim command As OleDbCommand = New OleDbCommand(query, con)
-                command.Parameters.AddWithValue("@id", strid)
+                command.Parameters.AddWithValue("@id", TextBox_id.Text)
                 command.ExecuteNonQuery()
                 con.Close()
             End If

@@ -46,8 +46,8 @@ Public Class reparation_new
         totalsomme()
         ' The short date string is converted back to Date, so the picker holds midnight of today.
         DateTimePicker_date_cheque.Value = Now.ToShortDateString
-        DateTimePicker_datein.Value = Now.ToShortDateString.ToString
-        DateTimePicker_dateout.Value = Now.ToShortDateString.ToString
+        DateTimePicker_datein.Value = Now.ToShortDateString
+        DateTimePicker_dateout.Value = Now.ToShortDateString
     End Sub
 
     'Si on est sur le dernier onglet, afficher un bouton enregistrer, sinon le cacher
@@ -328,12 +328,11 @@ Public Class reparation_new
         ' the key filters accept only the comma as a decimal separator.
         If (Double.TryParse(TextBox_prix_pieces.Text, d) AndAlso Double.TryParse(TextBox_prix_mo.Text, a) AndAlso Double.TryParse(TextBox_autres_frais.Text, aa) AndAlso Double.TryParse(TextBox_prix_remorq.Text, aaa)) Then
             Dim s As Double = d + a + aa + aaa
-            Dim ss As Double = s
 
             ' The four-part sum is treated as the TTC amount and HT is derived from it. The Double
             ' is turned into text with the current culture when assigned to Text.
-            TextBox_total_ht.Text = Math.Round(ss / (1 + My.Settings.tva), 2)
-            TextBox_total_ttc.Text = ss.ToString
+            TextBox_total_ht.Text = Math.Round(s / (1 + My.Settings.tva), 2)
+            TextBox_total_ttc.Text = s.ToString
         Else
             TextBox_total_ht.Text = "0"
         End If
@@ -357,8 +356,6 @@ Public Class reparation_new
             ' Example: total TTC 120 and advance 20 give reste TTC 100, and reste 100 divided by
             ' 1 + tva (83,33 at 20 %).
             Dim s As Double = d - dd
-            Dim ss As Double = s * My.Settings.tva
-
             TextBox_reste.Text = Math.Round(s / (1 + My.Settings.tva), 2)
             TextBox_reste_ttc.Text = s.ToString
         Else
@@ -673,7 +670,6 @@ Public Class reparation_new
                 ' This clears the shown L4 text before the list is refilled for the new L3 value.
                 ComboBox_piece_L4.ResetText()
 
-                Dim selectedL3 As String = ComboBox_piece_L3.SelectedItem.ToString()
                 ' filtrer L4 en fonction de L3
                 RemplirComboBoxPieceL4()
             End If
@@ -688,7 +684,6 @@ Public Class reparation_new
         Try
             If ComboBox_piece_L4.SelectedIndex <> -1 Then
                 ComboBox_piece_L5.ResetText()
-                Dim a As String = ComboBox_piece_L4.SelectedItem.ToString()
                 ' filtrer L5 en fonction de L4
                 RemplirComboBoxPieceL5()
             End If
@@ -744,9 +739,8 @@ Public Class reparation_new
     Private Sub ComboBox_Marque_vhl_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox_Marque_vhl.SelectedIndexChanged
 
         If Not ComboBox_Marque_vhl.SelectedIndex = -1 Then
-            Dim a As String = ComboBox_Marque_vhl.SelectedItem.ToString()
             ' Remplir ComboBox_modele en fonction de la marque sélectionnée
-            RemplirComboBoxModele(a)
+            RemplirComboBoxModele(ComboBox_Marque_vhl.SelectedItem.ToString())
         End If
 
     End Sub
@@ -755,9 +749,8 @@ Public Class reparation_new
 
         Try
             If Not ComboBox_Marque_vhl.SelectedIndex = -1 Then
-                Dim a As String = ComboBox_Marque_vhl.SelectedItem.ToString()
                 ' Remplir ComboBox_modele en fonction de la marque sélectionnée
-                RemplirComboBoxModele(a)
+                RemplirComboBoxModele(ComboBox_Marque_vhl.SelectedItem.ToString())
             End If
 
         Catch ex As Exception
