@@ -279,7 +279,7 @@ Public Class Facture_view
             End If
 
         Catch ex As Exception
-            MsgBox("Erreur lors de la création de la facture !" + vbCrLf + ex.Message)
+            MsgBox(ERROR_FACTURE_CREATION + vbCrLf + ex.Message)
         End Try
     End Sub
 End Class

@@ -35,14 +35,14 @@ Public Class Login_form
             Else
                 ' Both fields are cleared and focus returns to the identifier, so the user retypes
                 ' the whole pair.
-                MsgBox("L'identifiant ou le mot de passe est incorrecte. Réssayez SVP !", MsgBoxStyle.Critical, "Authentification")
+                MsgBox(ERROR_USER_ID, MsgBoxStyle.Critical, "Authentification")
                 Login_TBox_id.ResetText()
                 Login_TBox_mdp.ResetText()
                 Login_TBox_id.Focus()
             End If
 
         Catch ex As Exception
-            MsgBox("Une erreur est survenu lors de la connexion à votre compte. Réessayez ! " + vbNewLine + ex.Message)
+            MsgBox(ERROR_LOGIN + vbNewLine + ex.Message)
         End Try
     End Sub
 

@@ -88,7 +88,7 @@ Public Class Modeles_vehicules
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 

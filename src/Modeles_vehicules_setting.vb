@@ -11,7 +11,7 @@ Public Class Modeles_vehicules_setting
         If My.Settings.role = "Admin" Then
             remplircomboboxmarques()
         Else
-            MsgBox("Pour accéder à cette ressource, vous devez être connecté avec un compte administrateur ! ")
+            MsgBox(ERROR_USERNOTADMIN)
             Me.Close()
         End If
 
@@ -41,7 +41,7 @@ Public Class Modeles_vehicules_setting
 
 
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
 
     End Sub
@@ -75,7 +75,7 @@ Public Class Modeles_vehicules_setting
 
                 con.Close()
 
-                MsgBox("Les données ont été enregistrées avec succès")
+                MsgBox(CONFIRM_DATA_ADD_OK)
                 ' Refreshes the main model list through its default form instance before this form
                 ' closes.
                 Modeles_vehicules.Button_refresh.PerformClick()
@@ -85,7 +85,7 @@ Public Class Modeles_vehicules_setting
                 MsgBox("Veuillez remplir les champs obligatoires (Marque, Modèle) pour continuer ")
             End If
         Catch ex As Exception
-            MsgBox("Une erreur s'est produite lors de l'ajout de données. Merci de réessayez !" & vbCrLf & ex.Message)
+            MsgBox(ERROR_DATA_ADD_KO & vbCrLf & ex.Message)
         Finally
 
         End Try
@@ -113,12 +113,12 @@ Public Class Modeles_vehicules_setting
                 cmd.ExecuteNonQuery()
 
                 con.Close()
-                MsgBox("L'actualisation des données à été réalisée avec succès. ")
+                MsgBox(UPDATE_SUCCESS)
                 Modeles_vehicules.Button_refresh.PerformClick()
             End If
 
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         Finally
             con.Close()
         End Try
@@ -142,7 +142,7 @@ Public Class Modeles_vehicules_setting
                     con.Close()
                 End Using
 
-                MsgBox("La suppression est effectuée avec succès")
+                MsgBox(DELETE_SUCCESS)
                 Modeles_vehicules.Button_refresh.PerformClick()
             End If
         Catch ex As Exception

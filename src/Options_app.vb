@@ -58,7 +58,7 @@ Public Class Options_app
             My.Settings.AddToStartup = True
         End If
         key.Close()
-        MsgBox("L'application va démarrer automatiquement lors du prochain démarrage de Windows. ", vbInformation)
+        MsgBox(ADDSTARTUPOK, vbInformation)
     End Sub
 
     Private Sub RemoveFromStartup()
@@ -69,7 +69,7 @@ Public Class Options_app
             My.Settings.AddToStartup = False
         End If
         key.Close()
-        MsgBox("L'application a été supprimée du démarrage automatique de Windows. ", vbInformation)
+        MsgBox(REMOVESTARTUPOK, vbInformation)
     End Sub
 #End Region
 
@@ -112,7 +112,7 @@ Public Class Options_app
     Private Sub Button_options_valider_Click(sender As Object, e As EventArgs) Handles Button_options_valider.Click
         Try
             If TextBox_datasource.Text Is Nothing Or TextBox_tx_tva.Text Is Nothing Or TextBox_company_name.Text Is Nothing Or TextBox_company_adress.Text Is Nothing Or TextBox_company_tel.Text Is Nothing Then
-                MsgBox("Merci de saisir une valeur dans les champs obligatoires ! ", vbCritical, "Merci de saisir une valeur dans les champs obligatoires ! ")
+                MsgBox(ERROR_TEXTE_VIDE, vbCritical, ERROR_TEXTE_VIDE)
             End If
             My.Settings.AddToStartup = CheckBox_autorun.CheckState
             My.Settings.date_period = ComboBox_date_period.Text
@@ -132,7 +132,7 @@ Public Class Options_app
             ' The success message and the closing below follow a save that went through only.
             Exit Sub
         End Try
-        MsgBox("Les données ont été enregistrées avec succès")
+        MsgBox(CONFIRM_DATA_ADD_OK)
         Me.Close()
     End Sub
 
@@ -254,7 +254,7 @@ Public Class Options_app
             My.Settings.datasource = TextBox_datasource.Text
             ' Enregistrer le nouveau chemin dans My Settings
             My.Settings.Save()
-            MsgBox("le nouveau fichier est sauvegradé avec succès! ")
+            MsgBox(CONFIRM_FILEPATH_OK)
         End If
     End Sub
 
@@ -313,7 +313,7 @@ Public Class Options_app
         If IO.Directory.Exists(folderPath) Then
             Process.Start("explorer.exe", folderPath)
         Else
-            MessageBox.Show("Le chemin du dossier n'est pas valide. ", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(ERROR_FILEPATH_NOT_EXIST, "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub
 

@@ -63,7 +63,7 @@ Public Class Welcome
             My.Settings.datasource = TextBox_datasource.Text
             ' Saved at once, so Annuler does not undo the new data file.
             My.Settings.Save()
-            MsgBox("le nouveau fichier est sauvegradé avec succès! ")
+            MsgBox(CONFIRM_FILEPATH_OK)
 
         End If
     End Sub

@@ -19,7 +19,7 @@ Module askuser1
                 End If
             Next
         Catch ex As Exception
-            MsgBox("Une erreur est survenu lors de la connexion à votre compte. Réessayez ! " + vbCrLf + ex.Message)
+            MsgBox(ERROR_LOGIN + vbCrLf + ex.Message)
 
         Finally
             con.Close()
@@ -29,7 +29,7 @@ Module askuser1
     Public Sub connecteduser()
         Try
             If My.Settings.Connected_user Is Nothing Then
-                MsgBox("Pour accéder à cette ressource, vous devez être connecté avec un compte utilisateur valide ! ", , "Ressource non accessible")
+                MsgBox(ERROR_USERNOTCONNECTED, , "Ressource non accessible")
                 Login_form.Show()
             End If
         Catch ex As Exception

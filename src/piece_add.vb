@@ -27,7 +27,7 @@ Public Class piece_add
                     cmd.Parameters.AddWithValue("@L4", TextBox_L4.Text)
                     cmd.Parameters.AddWithValue("@L5", TextBox_L5.Text)
                     cmd.ExecuteNonQuery()
-                    MessageBox.Show("Les données ont été enregistrées avec succès")
+                    MessageBox.Show(CONFIRM_DATA_ADD_OK)
                 End Using
                 con.Close()
 
@@ -38,7 +38,7 @@ Public Class piece_add
                 MsgBox("Veuillez indiquer au moins un items pour L1, L2 et L3 pour ajouter une nouvelle pièce.")
             End If
         Catch ex As Exception
-                MessageBox.Show("Une erreur s'est produite lors de l'ajout de données. Merci de réessayez !" & vbCrLf & ex.Message)
+                MessageBox.Show(ERROR_DATA_ADD_KO & vbCrLf & ex.Message)
             Finally
             End Try
     End Sub

@@ -30,7 +30,7 @@ Public Class reparation_new
                 cmd.ExecuteNonQuery()
             End Using
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         Finally
             con.Close()
         End Try
@@ -102,7 +102,7 @@ Public Class reparation_new
             End Using
             con.Close()
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -124,7 +124,7 @@ Public Class reparation_new
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -145,7 +145,7 @@ Public Class reparation_new
             End Using
             con.Close()
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -168,7 +168,7 @@ Public Class reparation_new
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
 
     End Sub
@@ -191,7 +191,7 @@ Public Class reparation_new
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
 
     End Sub
@@ -214,7 +214,7 @@ Public Class reparation_new
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
 
     End Sub
@@ -237,7 +237,7 @@ Public Class reparation_new
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -264,7 +264,7 @@ Public Class reparation_new
             End Using
             con.Close()
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -287,7 +287,7 @@ Public Class reparation_new
             End Using
             con.Close()
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
 
     End Sub
@@ -312,7 +312,7 @@ Public Class reparation_new
             End Using
             con.Close()
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -468,7 +468,7 @@ Public Class reparation_new
                 cmd.Parameters.AddWithValue("@fournisseur", ComboBox_fournisseur.Text)
 
                 cmd.ExecuteNonQuery()
-                MessageBox.Show("Les données ont été enregistrées avec succès")
+                MessageBox.Show(CONFIRM_DATA_ADD_OK)
             End Using
 
         Catch ex As Exception
@@ -604,7 +604,7 @@ Public Class reparation_new
 
             Else
                 ' Affichage du message d'erreur
-                MessageBox.Show("Veuillez saisir un nombre valide dans le champs !")
+                MessageBox.Show(ERROR_PIECES_VALEURNONVALIDE)
                 ' Réinitialisation d'un champ texte pour empêcher la soumission du formulaire
                 TextBox_total_pu.Clear()
             End If
@@ -754,7 +754,7 @@ Public Class reparation_new
             End If
 
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
 
     End Sub
@@ -767,8 +767,7 @@ Public Class reparation_new
             ' is dropped and a message is shown.
             If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ","c AndAlso Not Char.IsControl(e.KeyChar) Then
                 e.Handled = True
-                MsgBox("Ce champs n'accepte que la saisie de chiffres (Ex: 123456,78)." & vbNewLine &
-                       "Veuillez réessayer !", MsgBoxStyle.Information, "Erreur de saisie")
+                MsgBox(ERROR_TEXTBOX_NUM, MsgBoxStyle.Information, "Erreur de saisie")
             End If
 
             ' A comma passes the first test, so this is the only check that stops a second one.
@@ -779,7 +778,7 @@ Public Class reparation_new
                 End If
             End If
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
 
     End Sub
@@ -789,8 +788,7 @@ Public Class reparation_new
         Try
             If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ","c AndAlso Not Char.IsControl(e.KeyChar) Then
                 e.Handled = True
-                MsgBox("Ce champs n'accepte que la saisie de chiffres (Ex: 123456,78)." & vbNewLine &
-                       "Veuillez réessayer !", MsgBoxStyle.Information, "Erreur de saisie")
+                MsgBox(ERROR_TEXTBOX_NUM, MsgBoxStyle.Information, "Erreur de saisie")
             End If
 
             If e.KeyChar = ","c Then
@@ -799,7 +797,7 @@ Public Class reparation_new
                 End If
             End If
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -807,8 +805,7 @@ Public Class reparation_new
         Try
             If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ","c AndAlso Not Char.IsControl(e.KeyChar) Then
                 e.Handled = True
-                MsgBox("Ce champs n'accepte que la saisie de chiffres (Ex: 123456,78)." & vbNewLine &
-                       "Veuillez réessayer !", MsgBoxStyle.Information, "Erreur de saisie")
+                MsgBox(ERROR_TEXTBOX_NUM, MsgBoxStyle.Information, "Erreur de saisie")
             End If
 
             If e.KeyChar = ","c Then
@@ -817,7 +814,7 @@ Public Class reparation_new
                 End If
             End If
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -827,8 +824,7 @@ Public Class reparation_new
         Try
             If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ","c AndAlso Not Char.IsControl(e.KeyChar) Then
                 e.Handled = True
-                MsgBox("Ce champs n'accepte que la saisie de chiffres (Ex: 123456,78)." & vbNewLine &
-                       "Veuillez réessayer !", MsgBoxStyle.Information, "Erreur de saisie")
+                MsgBox(ERROR_TEXTBOX_NUM, MsgBoxStyle.Information, "Erreur de saisie")
             End If
 
             If e.KeyChar = ","c Then
@@ -837,7 +833,7 @@ Public Class reparation_new
                 End If
             End If
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -845,8 +841,7 @@ Public Class reparation_new
         Try
             If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ","c AndAlso Not Char.IsControl(e.KeyChar) Then
                 e.Handled = True
-                MsgBox("Ce champs n'accepte que la saisie de chiffres (Ex: 123456,78)." & vbNewLine &
-                       "Veuillez réessayer !", MsgBoxStyle.Information, "Erreur de saisie")
+                MsgBox(ERROR_TEXTBOX_NUM, MsgBoxStyle.Information, "Erreur de saisie")
             End If
 
             If e.KeyChar = ","c Then
@@ -855,7 +850,7 @@ Public Class reparation_new
                 End If
             End If
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -863,8 +858,7 @@ Public Class reparation_new
         Try
             If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ","c AndAlso Not Char.IsControl(e.KeyChar) Then
                 e.Handled = True
-                MsgBox("Ce champs n'accepte que la saisie de chiffres (Ex: 123456,78)." & vbNewLine &
-                       "Veuillez réessayer !", MsgBoxStyle.Information, "Erreur de saisie")
+                MsgBox(ERROR_TEXTBOX_NUM, MsgBoxStyle.Information, "Erreur de saisie")
             End If
 
             If e.KeyChar = ","c Then
@@ -873,7 +867,7 @@ Public Class reparation_new
                 End If
             End If
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -883,10 +877,10 @@ Public Class reparation_new
             ' keys.
             If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsLetter(e.KeyChar) AndAlso e.KeyChar <> "-" AndAlso Not Char.IsControl(e.KeyChar) Then
                 e.Handled = True
-                MsgBox("La saisie comporte des caractères non valide. Veuillez réessayer !", MsgBoxStyle.Information, "Erreur de saisie")
+                MsgBox(ERROR_TEXTBOX_NOCONFORMVALUE, MsgBoxStyle.Information, "Erreur de saisie")
             End If
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -906,8 +900,7 @@ Public Class reparation_new
         Try
             If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ","c AndAlso Not Char.IsControl(e.KeyChar) Then
                 e.Handled = True
-                MsgBox("Ce champs n'accepte que la saisie de chiffres (Ex: 123456,78)." & vbNewLine &
-                       "Veuillez réessayer !", MsgBoxStyle.Information, "Erreur de saisie")
+                MsgBox(ERROR_TEXTBOX_NUM, MsgBoxStyle.Information, "Erreur de saisie")
             End If
 
             If e.KeyChar = ","c Then
@@ -916,7 +909,7 @@ Public Class reparation_new
                 End If
             End If
         Catch ex As Exception
-            MsgBox("Erreur lors de l'éxécution de la tâche. " & ex.Message)
+            MsgBox(ERROR_GENERIQUE & ex.Message)
         End Try
     End Sub
 
@@ -979,12 +972,12 @@ Public Class reparation_new
 
                 command.ExecuteNonQuery()
 
-                MessageBox.Show("Les données ont été enregistrées avec succès")
+                MessageBox.Show(CONFIRM_DATA_ADD_OK)
 
             End Using
 
         Catch ex As Exception
-            MessageBox.Show("Une erreur s'est produite lors de l'ajout de données. Merci de réessayez !" & vbNewLine & ex.Message)
+            MessageBox.Show(ERROR_DATA_ADD_KO & vbNewLine & ex.Message)
             Exit Sub
         Finally
             con.Close()
