@@ -181,7 +181,7 @@ Public Class Facture_view
                 ' Fournisseur de services (Company)
                 Dim supplierInfo As New Paragraph("Fournisseur de services:" & vbNewLine & TextBox_company_name.Text & vbNewLine & TextBox_company_adress.Text & vbNewLine & TextBox_company_tel.Text, font)
                 Dim supplierCell As New PdfPCell(supplierInfo)
-                supplierCell.Border = 0 ' No border
+                supplierCell.Border = Rectangle.NO_BORDER
                 supplierCell.HorizontalAlignment = PdfPCell.ALIGN_LEFT
                 supplierCell.VerticalAlignment = PdfPCell.ALIGN_TOP ' Ensure vertical alignment to the top
                 detailsTable.AddCell(supplierCell)
@@ -189,7 +189,7 @@ Public Class Facture_view
                 ' Client
                 Dim clientInfo As New Paragraph("Client:" & vbNewLine & TextBox_client_name.Text & vbNewLine & TextBox_client_adress.Text & vbNewLine & TextBox_client_tel.Text, font)
                 Dim clientCell As New PdfPCell(clientInfo)
-                clientCell.Border = 0 ' No border
+                clientCell.Border = Rectangle.NO_BORDER
                 clientCell.HorizontalAlignment = PdfPCell.ALIGN_LEFT
                 clientCell.VerticalAlignment = PdfPCell.ALIGN_TOP ' Ensure vertical alignment to the top
                 detailsTable.AddCell(clientCell)
